@@ -1,0 +1,49 @@
+Partial Class EC_V31
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Menu_Bloquear_EC18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Matricula_EC19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC18 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Matricula_EC18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC17 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC17 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC09 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC09 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC09 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC09 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC09 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC09 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC09 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC09 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC10 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC10 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC12 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC12 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC01 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC01 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC01 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,52 @@
+Partial Class Ingreso_Alumnos_V3
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Check_19 As System.Windows.Forms.CheckBox
+    Friend WithEvents CMSEC01 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC01 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PBEC01 As System.Windows.Forms.PictureBox
+    Friend WithEvents CMSEC02 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC02 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC04 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC04 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC03 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC03 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC05 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC05 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents CMSEC06 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC06 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC06 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC06 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC06 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,49 @@
+Partial Class LC_V31
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Matricula_EC37 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC38 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC38 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC39 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC39 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC40 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC40 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC33 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC33 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC34 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC34 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC34 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,50 @@
+Partial Class LC_V31
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Menu_Instalar_EC34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC35 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC35 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC29 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC29 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Matricula_EC30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC31 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC31 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC32 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC32 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC24 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC24 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC21 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC21 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC21 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,49 @@
+Partial Class LC_V31
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Menu_Apagar_EC21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC22 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC22 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC23 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC23 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC08 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC08 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC08 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC08 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC08 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC08 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC08 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC08 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC07 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC07 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC07 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC07 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC07 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC07 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC07 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC07 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC16 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC16 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC13 As System.Windows.Forms.ContextMenuStrip
+End Class

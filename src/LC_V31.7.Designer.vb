@@ -1,0 +1,52 @@
+Partial Class LC_V31
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Menu_Matricula_EC13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC13 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC14 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC14 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC15 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC15 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC20 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC20 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC36 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC36 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC28 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Menu_Matricula_EC28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Matricula_EC28 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Menu_Encender_EC28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Apagar_EC28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Bloquear_EC28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Reiniciar_EC28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Instalar_EC28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC25 As System.Windows.Forms.ContextMenuStrip
+End Class
