@@ -55,145 +55,145 @@ Partial Public Class EC_V22
         ' A station that answers is shown with the PBECBloqueada image and one that does not with
         ' PBECApagada. Each ping waits at most 100 ms, so a pass over all 24 stations can take
         ' about 2.4 s.
-        If My.Computer.Network.Ping("192.168.11.1", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "1", 100) Then
             PBEC01.Image = PBECBloqueada.Image
         Else
             PBEC01.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.2", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "2", 100) Then
             PBEC02.Image = PBECBloqueada.Image
         Else
             PBEC02.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.3", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "3", 100) Then
             PBEC03.Image = PBECBloqueada.Image
         Else
             PBEC03.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.4", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "4", 100) Then
             PBEC04.Image = PBECBloqueada.Image
         Else
             PBEC04.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.5", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "5", 100) Then
             PBEC05.Image = PBECBloqueada.Image
         Else
             PBEC05.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.6", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "6", 100) Then
             PBEC06.Image = PBECBloqueada.Image
         Else
             PBEC06.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.7", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "7", 100) Then
             PBEC07.Image = PBECBloqueada.Image
         Else
             PBEC07.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.8", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "8", 100) Then
             PBEC08.Image = PBECBloqueada.Image
         Else
             PBEC08.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.9", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "9", 100) Then
             PBEC09.Image = PBECBloqueada.Image
         Else
             PBEC09.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.10", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "10", 100) Then
             PBEC10.Image = PBECBloqueada.Image
         Else
             PBEC10.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.11", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "11", 100) Then
             PBEC11.Image = PBECBloqueada.Image
         Else
             PBEC11.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.12", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "12", 100) Then
             PBEC12.Image = PBECBloqueada.Image
         Else
             PBEC12.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.13", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "13", 100) Then
             PBEC13.Image = PBECBloqueada.Image
         Else
             PBEC13.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.14", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "14", 100) Then
             PBEC14.Image = PBECBloqueada.Image
         Else
             PBEC14.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.15", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "15", 100) Then
             PBEC15.Image = PBECBloqueada.Image
         Else
             PBEC15.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.16", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "16", 100) Then
             PBEC16.Image = PBECBloqueada.Image
         Else
             PBEC16.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.17", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "17", 100) Then
             PBEC17.Image = PBECBloqueada.Image
         Else
             PBEC17.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.18", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "18", 100) Then
             PBEC18.Image = PBECBloqueada.Image
         Else
             PBEC18.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.19", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "19", 100) Then
             PBEC19.Image = PBECBloqueada.Image
         Else
             PBEC19.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.20", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "20", 100) Then
             PBEC20.Image = PBECBloqueada.Image
         Else
             PBEC20.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.21", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "21", 100) Then
             PBEC21.Image = PBECBloqueada.Image
         Else
             PBEC21.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.22", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "22", 100) Then
             PBEC22.Image = PBECBloqueada.Image
         Else
             PBEC22.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.23", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "23", 100) Then
             PBEC23.Image = PBECBloqueada.Image
         Else
             PBEC23.Image = PBECApagada.Image
         End If
 
-        If My.Computer.Network.Ping("192.168.11.24", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "24", 100) Then
             PBEC24.Image = PBECBloqueada.Image
         Else
             PBEC24.Image = PBECApagada.Image
@@ -201,7 +201,7 @@ Partial Public Class EC_V22
     End Function
 
     Function Verificar_Estado_de_Red__EC11()
-        If My.Computer.Network.Ping("192.168.11.11", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "11", 100) Then
             PBEC11.Image = PBECBloqueada.Image
         Else
             PBEC11.Image = PBECApagada.Image
@@ -209,7 +209,7 @@ Partial Public Class EC_V22
 
     End Function
     Function Verificar_Estado_de__Red_EC09()
-        If My.Computer.Network.Ping("192.168.11.9", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "9", 100) Then
             PBEC09.Image = PBECBloqueada.Image
         Else
             PBEC09.Image = PBECApagada.Image
@@ -219,7 +219,7 @@ Partial Public Class EC_V22
 
 
     Function Verificar_Estado_de__Red_EC10()
-        If My.Computer.Network.Ping("192.168.11.10", 100) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "10", 100) Then
             PBEC10.Image = PBECBloqueada.Image
         Else
             PBEC10.Image = PBECApagada.Image
@@ -310,7 +310,7 @@ Partial Public Class EC_V22
 
     Private Sub Encender_TSMI_EC11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Encender_EC11.Click
 
-        Dim IP As String = "192.168.11.11"
+        Dim IP As String = My.Settings.Red_EC & "11"
 
         Dim MAC As String = "wolcmd A4:1F:72:88:C8:FC 192.168.11.11 255.255.255.0 1"
         ' MsgBox returns a MsgBoxResult, and storing it in a String keeps its number, e.g. "6" for
@@ -346,7 +346,7 @@ Partial Public Class EC_V22
             PBEC11.Image = PBECApagando1.Image
 
             ' Waits up to 20 s for a reply. A reply means the station has not gone down yet.
-            If My.Computer.Network.Ping("192.168.11.11", 20000) = True Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "11", 20000) = True Then
                 MsgBox("Responde al Ping.") 'the user's computer was found
             Else
                 MsgBox("No Responde al Ping.") 'the user's computer was not found
@@ -428,7 +428,7 @@ Partial Public Class EC_V22
             ' Waits up to 40 s for the station to answer after the wake packet. Counting the 60 s
             ' wait on success and the 40 s wait at 421, Yes can block the panel for about 140 s
             ' before the final check.
-            If My.Computer.Network.Ping("192.168.11.9", 40000) = True Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "9", 40000) = True Then
                 Thread.Sleep(60000)
                 MsgBox("Responde al Ping.") 'the user's computer was found
             Else

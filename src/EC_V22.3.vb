@@ -20,7 +20,7 @@ Partial Public Class EC_V22
 
             ' Ping waits up to 20 seconds. A reply means the machine has not finished shutting
             ' down yet.
-            If My.Computer.Network.Ping("192.168.11.9", 20000) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "9", 20000) Then
                 System.Threading.Thread.Sleep(20000) ' PAUSAMOS LA EJECUCIÓN POR 20 SEG
                 MsgBox("Responde al Ping.")
             Else
@@ -51,7 +51,7 @@ Partial Public Class EC_V22
 
             ' A booting machine may not answer within 40 seconds, so the off image can appear even
             ' though the wake packet was sent.
-            If My.Computer.Network.Ping("192.168.11.10", 40000) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "10", 40000) Then
                 System.Threading.Thread.Sleep(60000) ' PAUSAMOS LA EJECUCIÓN POR 60 SEG
                 MsgBox("Responde al Ping.")
 
@@ -70,11 +70,11 @@ Partial Public Class EC_V22
     End Sub
 
     Private Sub EC_V22_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
-        EC_V23.Show()
+        EC_V31.Show()
     End Sub
 
     Private Sub EC_V22_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
-        EC_V23.Show()
+        EC_V31.Show()
     End Sub
 
     Private Sub CMSEC11_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles CMSEC11.Opening

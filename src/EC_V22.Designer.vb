@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class EC_V22
     Inherits System.Windows.Forms.Form
 
@@ -1787,4 +1788,79 @@ Partial Class EC_V22
 
     End Sub
 
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents ToolStripMenuItem74 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem75 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem76 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC19 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem69 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem70 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem71 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem72 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC22 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem81 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem82 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem83 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem84 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC18 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem65 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem66 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem67 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem68 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC17 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem61 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem62 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem63 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem64 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC14 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem41 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem42 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem43 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem44 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC13 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC08 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC07 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC06 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Tiempo As System.Windows.Forms.Timer
+    Friend WithEvents CMSEC01 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSEC12 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSMEC01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PBEC19 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC22 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC18 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC17 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC08 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC07 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC06 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC16 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC15 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC05 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC04 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC03 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC02 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC01 As System.Windows.Forms.PictureBox
+    Friend WithEvents PBEC12 As System.Windows.Forms.PictureBox
 End Class

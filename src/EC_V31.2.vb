@@ -8,7 +8,7 @@ Partial Public Class EC_V31
     ''' </summary>
     Dim Adaptador As MySqlDataAdapter
     Dim Datos As DataSet
-    Dim Conexion As MySqlConnection
+    Dim Conexion As New MySqlConnection
     Dim Registra As MySqlCommand
 
     Private Sub Matricula_EC01_KeyDown(sender As Object, e As KeyEventArgs) Handles Matricula_EC01.KeyDown
@@ -109,7 +109,7 @@ Partial Public Class EC_V31
     Sub Verificar_Encendido_EC01()
         ' A computer that answers is shown with the locked image, not as free. No reply within 500
         ' ms shows it as off.
-        If My.Computer.Network.Ping("192.168.11.1", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "1", 500) Then
             PBEC01.Image = PBECBloqueada.Image
         Else
             PBEC01.Image = PBECApagada.Image
@@ -117,7 +117,7 @@ Partial Public Class EC_V31
     End Sub
 
     Sub Verificar_Estado_de_Red_EC01()
-        If My.Computer.Network.Ping("192.168.11.1", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "1", 500) Then
             PBEC01.Image = PBECBloqueada.Image
         Else
             PBEC01.Image = PBECApagada.Image
@@ -132,7 +132,7 @@ Partial Public Class EC_V31
             Shell("cmd.exe /C" + sql2, AppWinStyle.MinimizedFocus, False, -1)
             PBEC01.Image = PBECApagando1.Image
             ' Shutdown takes longer than this check, so the computer usually still answers here.
-            If My.Computer.Network.Ping("192.168.11.1", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "1", 500) Then
                 MsgBox("Responde al Ping.")
 
             Else
@@ -277,7 +277,7 @@ Partial Public Class EC_V31
         Verificar_Estado_de_Red_EC02()
     End Sub
     Sub Verificar_Encendido_EC02()
-        If My.Computer.Network.Ping("192.168.11.2", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "2", 500) Then
             PBEC02.Image = PBECBloqueada.Image
         Else
             PBEC02.Image = PBECApagada.Image
@@ -285,7 +285,7 @@ Partial Public Class EC_V31
     End Sub
 
     Sub Verificar_Estado_de_Red_EC02()
-        If My.Computer.Network.Ping("192.168.11.2", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "2", 500) Then
             PBEC02.Image = PBECBloqueada.Image
         Else
             PBEC02.Image = PBECApagada.Image
@@ -299,7 +299,7 @@ Partial Public Class EC_V31
         If Apagar = MsgBoxResult.Yes Then
             Shell("cmd.exe /C" + sql2, AppWinStyle.MinimizedFocus, False, -1)
             PBEC02.Image = PBECApagando1.Image
-            If My.Computer.Network.Ping("192.168.11.2", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "2", 500) Then
                 MsgBox("Responde al Ping.")
 
             Else
@@ -428,7 +428,7 @@ Partial Public Class EC_V31
         Verificar_Estado_de_Red_EC03()
     End Sub
     Sub Verificar_Encendido_EC03()
-        If My.Computer.Network.Ping("192.168.11.3", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "3", 500) Then
             PBEC03.Image = PBECBloqueada.Image
         Else
             PBEC03.Image = PBECApagada.Image
@@ -436,7 +436,7 @@ Partial Public Class EC_V31
     End Sub
 
     Sub Verificar_Estado_de_Red_EC03()
-        If My.Computer.Network.Ping("192.168.11.3", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "3", 500) Then
             PBEC03.Image = PBECBloqueada.Image
         Else
             PBEC03.Image = PBECApagada.Image
@@ -450,7 +450,7 @@ Partial Public Class EC_V31
         If Apagar = MsgBoxResult.Yes Then
             Shell("cmd.exe /C" + sql2, AppWinStyle.MinimizedFocus, False, -1)
             PBEC03.Image = PBECApagando1.Image
-            If My.Computer.Network.Ping("192.168.11.3", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "3", 500) Then
                 MsgBox("Responde al Ping.")
 
             Else

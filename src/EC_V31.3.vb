@@ -150,7 +150,7 @@ Partial Public Class EC_V31
 
     Public Sub Verificar_Encendido_EC21()
         ' 500 ms timeout. A reply shows the locked image and no reply shows the off image.
-        If My.Computer.Network.Ping("192.168.11.21", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "21", 500) Then
             PBEC21.Image = PBECBloqueada.Image
         Else
             PBEC21.Image = PBECApagada.Image
@@ -158,7 +158,7 @@ Partial Public Class EC_V31
     End Sub
 
     Public Sub Verificar_Estado_de_Red_EC21()
-        If My.Computer.Network.Ping("192.168.11.21", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "21", 500) Then
             PBEC21.Image = PBECBloqueada.Image
         Else
             PBEC21.Image = PBECApagada.Image
@@ -177,7 +177,7 @@ Partial Public Class EC_V31
             ' Shown as soon as the request is sent. The ping runs at once, so a reply only means
             ' the machine had not yet gone down.
             PBEC21.Image = PBECApagando1.Image
-            If My.Computer.Network.Ping("192.168.11.21", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "21", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -319,7 +319,7 @@ Partial Public Class EC_V31
     End Sub
 
     Public Sub Verificar_Encendido_EC22()
-        If My.Computer.Network.Ping("192.168.11.22", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "22", 500) Then
             PBEC22.Image = PBECBloqueada.Image
         Else
             PBEC22.Image = PBECApagada.Image
@@ -327,7 +327,7 @@ Partial Public Class EC_V31
     End Sub
 
     Public Sub Verificar_Estado_de_Red_EC22()
-        If My.Computer.Network.Ping("192.168.11.22", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "22", 500) Then
             PBEC22.Image = PBECBloqueada.Image
         Else
             PBEC22.Image = PBECApagada.Image
@@ -346,7 +346,7 @@ Partial Public Class EC_V31
             Shell("cmd.exe /C" & Comando_OFF, 2)
 
             PBEC22.Image = PBECApagando1.Image
-            If My.Computer.Network.Ping("192.168.11.22", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "22", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -485,7 +485,7 @@ Partial Public Class EC_V31
     End Sub
 
     Public Sub Verificar_Encendido_EC23()
-        If My.Computer.Network.Ping("192.168.11.23", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "23", 500) Then
             PBEC23.Image = PBECBloqueada.Image
         Else
             PBEC23.Image = PBECApagada.Image
@@ -494,7 +494,7 @@ Partial Public Class EC_V31
 
 
     Public Sub Verificar_Estado_de_Red_EC23()
-        If My.Computer.Network.Ping("192.168.11.23", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "23", 500) Then
             PBEC23.Image = PBECBloqueada.Image
         Else
             PBEC23.Image = PBECApagada.Image
@@ -513,7 +513,7 @@ Partial Public Class EC_V31
             Shell("cmd.exe /C" & Comando_OFF, 2)
 
             PBEC23.Image = PBECApagando1.Image
-            If My.Computer.Network.Ping("192.168.11.23", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "23", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")

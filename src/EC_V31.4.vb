@@ -133,7 +133,7 @@ Partial Public Class EC_V31
     ''' </summary>
     Public Sub Verificar_Encendido_EC24()
 
-        If My.Computer.Network.Ping("192.168.11.24", 500) = True Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "24", 500) = True Then
             PBEC24.Image = PBECBloqueada.Image
         Else
             PBEC24.Image = PBECApagada.Image
@@ -146,7 +146,7 @@ Partial Public Class EC_V31
     ''' </summary>
     Public Sub Verificar_Estado_de_Red_EC24()
         ''Realiza la Verificacion si Responde al Ping
-        If My.Computer.Network.Ping("192.168.11.24", 500) = True Then
+        If My.Computer.Network.Ping(My.Settings.Red_EC & "24", 500) = True Then
             PBEC24.Image = PBECBloqueada.Image
         Else
             PBEC24.Image = PBECApagada.Image
@@ -170,7 +170,7 @@ Partial Public Class EC_V31
             Shell("cmd.exe /C" & h, AppWinStyle.MinimizedFocus)
             PBEC24.Image = PBECApagando1.Image
             ''--------------------------------------------------------------------------------------------
-            If My.Computer.Network.Ping("192.168.11.24", 500) = True Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "24", 500) = True Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")

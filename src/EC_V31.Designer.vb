@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class EC_V31
     Inherits System.Windows.Forms.Form
 
@@ -2358,4 +2359,5 @@ Partial Class EC_V31
         Me.PerformLayout()
 
     End Sub
+    Private components As System.ComponentModel.IContainer
 End Class

@@ -82,11 +82,92 @@ Partial Public Class EC_V31
         ' A failed open is only reported in a message box. Load still finishes and the form opens
         ' with Conexion left closed, so later database calls must not assume an open connection.
         Try
-            Conexion.ConnectionString = "server=203.0.113.5;user=ca;password=YOUR_DB_PASSWORD;database=ca"
+            Conexion.ConnectionString = My.Settings.Conexion_ca
             Conexion.Open()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Pings the station Equipo ("04") with the lab's prefix and shows its picture PBECnn locked
+    ''' on a reply, off otherwise, as Verificar_Estado_de_Red_EC01 does.
+    ''' </summary>
+    Sub Verificar_Estado_de_Red(ByVal Equipo As String)
+        Dim Imagen As PictureBox = Controls("PBEC" & Equipo)
+        If My.Computer.Network.Ping(My.Settings.Red_EC & CInt(Equipo), 500) Then
+            Imagen.Image = PBECBloqueada.Image
+        Else
+            Imagen.Image = PBECApagada.Image
+        End If
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC04()
+        Verificar_Estado_de_Red("04")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC05()
+        Verificar_Estado_de_Red("05")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC06()
+        Verificar_Estado_de_Red("06")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC07()
+        Verificar_Estado_de_Red("07")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC08()
+        Verificar_Estado_de_Red("08")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC09()
+        Verificar_Estado_de_Red("09")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC10()
+        Verificar_Estado_de_Red("10")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC11()
+        Verificar_Estado_de_Red("11")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC12()
+        Verificar_Estado_de_Red("12")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC13()
+        Verificar_Estado_de_Red("13")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC14()
+        Verificar_Estado_de_Red("14")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC15()
+        Verificar_Estado_de_Red("15")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC16()
+        Verificar_Estado_de_Red("16")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC17()
+        Verificar_Estado_de_Red("17")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC18()
+        Verificar_Estado_de_Red("18")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC19()
+        Verificar_Estado_de_Red("19")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC20()
+        Verificar_Estado_de_Red("20")
     End Sub
 
 End Class

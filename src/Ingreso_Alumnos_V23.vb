@@ -9,7 +9,7 @@ Public Class Ingreso_Alumnos_V23
     ''' </summary>
     Private Sub Ingreso_Alumnos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            conexion.ConnectionString = "server=203.0.113.5;user=control_de_accesos;password=<password>;database=control_de_accesos"
+            conexion.ConnectionString = My.Settings.Conexion_control_de_accesos
             conexion.Open()
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -17,29 +17,29 @@ Partial Public Class Ingreso_Alumnos_V3
     ''' <summary>
     ''' One connection, opened at load, serves every query and command in the form.
     ''' </summary>
-    Dim Conexion As MySqlConnection ' conexion con la bd
+    Dim Conexion As New MySqlConnection ' conexion con la bd
     Dim Registra As MySqlCommand
     'Inicio del programa al ejecutarse el formulario
     Private Sub Ingreso_Alumnos_V3_Load(sender As Object, e As EventArgs)
         ' These addresses are repeated as literals in each seat's menu handlers, so a changed
         ' address must be changed in both places.
-        Dim IP_EC01 As String = "192.168.11.1"
-        Dim IP_EC02 As String = "192.168.11.2"
-        Dim IP_EC03 As String = "192.168.11.3"
-        Dim IP_EC04 As String = "192.168.11.4"
-        Dim IP_EC05 As String = "192.168.11.5"
-        Dim IP_EC06 As String = "192.168.11.6"
-        Dim IP_EC09 As String = "192.168.11.9"
-        Dim IP_EC10 As String = "192.168.11.10"
-        Dim IP_EC12 As String = "192.168.11.11"
-        Dim IP_EC11 As String = "192.168.11.12"
-        Dim IP_EC17 As String = "192.168.11.17"
-        Dim IP_EC18 As String = "192.168.11.18"
-        Dim IP_EC19 As String = "192.168.11.19"
+        Dim IP_EC01 As String = My.Settings.Red_EC & "1"
+        Dim IP_EC02 As String = My.Settings.Red_EC & "2"
+        Dim IP_EC03 As String = My.Settings.Red_EC & "3"
+        Dim IP_EC04 As String = My.Settings.Red_EC & "4"
+        Dim IP_EC05 As String = My.Settings.Red_EC & "5"
+        Dim IP_EC06 As String = My.Settings.Red_EC & "6"
+        Dim IP_EC09 As String = My.Settings.Red_EC & "9"
+        Dim IP_EC10 As String = My.Settings.Red_EC & "10"
+        Dim IP_EC12 As String = My.Settings.Red_EC & "12"
+        Dim IP_EC11 As String = My.Settings.Red_EC & "11"
+        Dim IP_EC17 As String = My.Settings.Red_EC & "17"
+        Dim IP_EC18 As String = My.Settings.Red_EC & "18"
+        Dim IP_EC19 As String = My.Settings.Red_EC & "19"
         Try
             ' If Open fails, the message is shown and loading carries on; later queries then
             ' report their own error through their Catch blocks.
-            Conexion.ConnectionString = "server=203.0.113.5;user=ca;password=DB_PASSWORD_PLACEHOLDER;database=ca"
+            Conexion.ConnectionString = My.Settings.Conexion_ca
             Conexion.Open()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -119,7 +119,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
     Private Sub Menu_Encender_EC01_Click(sender As Object, e As EventArgs) Handles Menu_Encender_EC01.Click
         Dim EncenderEC01 As String
-        Dim IP_EC01 As String = "192.168.11.1"
+        Dim IP_EC01 As String = My.Settings.Red_EC & "1"
         Dim opc As String
         ' The MAC address in this command appears nowhere else, so it must belong to this seat's
         ' machine.
@@ -186,7 +186,7 @@ Partial Public Class Ingreso_Alumnos_V3
             PBEC01.Image = PBECApagando1.Image
             ' This ping waits at most 500 ms; whichever branch runs, the icon ends as off after
             ' the 3 s wait below.
-            If My.Computer.Network.Ping("192.168.11.1", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "1", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -222,7 +222,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
     Private Sub Menu_Reiniciar_EC01_Click(sender As Object, e As EventArgs) Handles Menu_Reiniciar_EC01.Click
         Dim ReiniciarEC01 As String
-        Dim IP_EC01 As String = "192.168.11.1"
+        Dim IP_EC01 As String = My.Settings.Red_EC & "1"
         ReiniciarEC01 = "shutdown -m \\" & "ec01" & " -r"
         Dim opc As String
         opc = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -309,7 +309,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
     Private Sub Menu_Encender_EC02_Click(sender As Object, e As EventArgs) Handles Menu_Encender_EC02.Click
         Dim EncenderEC02 As String
-        Dim IP_EC02 As String = "192.168.11.2"
+        Dim IP_EC02 As String = My.Settings.Red_EC & "2"
         Dim opc As String
         ' This MAC address belongs to seat 02 only.
         EncenderEC02 = "wolcmd A4:1F:72:87:C1:99 192.168.11.2 255.255.255.0 1"
@@ -367,7 +367,7 @@ Partial Public Class Ingreso_Alumnos_V3
         If opc = MsgBoxResult.Yes Then
             Shell("cmd.exe /C" & ApagarEC02, AppWinStyle.MinimizedFocus)
             PBEC02.Image = PBECApagando1.Image
-            If My.Computer.Network.Ping("192.168.11.2", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "2", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -398,7 +398,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
     Private Sub Menu_Reiniciar_EC02_Click(sender As Object, e As EventArgs) Handles Menu_Reiniciar_EC02.Click
         Dim ReiniciarEC02 As String
-        Dim IP_EC02 As String = "192.168.11.2"
+        Dim IP_EC02 As String = My.Settings.Red_EC & "2"
         ReiniciarEC02 = "shutdown -m \\" & "ec02" & " -r"
         Dim opc As String
         opc = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -512,7 +512,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
     Private Sub Menu_Encender_EC03_Click(sender As Object, e As EventArgs) Handles Menu_Encender_EC03.Click
         Dim EncenderEC03 As String
-        Dim IP_EC03 As String = "192.168.11.3"
+        Dim IP_EC03 As String = My.Settings.Red_EC & "3"
         Dim opc As String
         EncenderEC03 = "wolcmd A4:1F:72:87:BD:EE 192.168.11.3 255.255.255.0 1"
         opc = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -534,7 +534,7 @@ Partial Public Class Ingreso_Alumnos_V3
         If opc = MsgBoxResult.Yes Then
             Shell("cmd.exe /C" & ApagarEC03, AppWinStyle.MinimizedFocus)
             PBEC03.Image = PBECApagando1.Image
-            If My.Computer.Network.Ping("192.168.11.3", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "3", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")

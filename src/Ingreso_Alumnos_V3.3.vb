@@ -26,7 +26,7 @@ Partial Public Class Ingreso_Alumnos_V3
         System.Threading.Thread.Sleep(3000)
     End Sub
     Private Sub Menu_Reiniciar_EC03_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Reiniciar_EC03.Click
-        Dim IP_EC03 = "192.168.11.3"
+        Dim IP_EC03 = My.Settings.Red_EC & "3"
         ' -m names the remote machine and -r restarts it.
         Dim Comando = "shutdown -m \\192.168.11.3 -r"
         Dim Forma As String
@@ -130,7 +130,7 @@ Partial Public Class Ingreso_Alumnos_V3
         End Select
     End Sub
     Private Sub Menu_Encender_EC04_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Encender_EC04.Click
-        Dim IP_EC04 = "192.168.11.4"
+        Dim IP_EC04 = My.Settings.Red_EC & "4"
         ' wolcmd takes the MAC, the target address and its subnet mask. The MAC must match the
         ' network card of this computer for the packet to wake it.
         Dim Comando = "wolcmd A4:1F:72:87:BC:9B 192.168.11.4 255.255.255.0 1"
@@ -197,7 +197,7 @@ Partial Public Class Ingreso_Alumnos_V3
             PBEC04.Image = PBECApagando1.Image
             ' Shell does not wait for shutdown, so this ping can run while the machine is still
             ' up. The 500 is the timeout in milliseconds.
-            If My.Computer.Network.Ping("192.168.11.4", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "4", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -225,7 +225,7 @@ Partial Public Class Ingreso_Alumnos_V3
         System.Threading.Thread.Sleep(3000)
     End Sub
     Private Sub Menu_Reiniciar_EC04_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Reiniciar_EC04.Click
-        Dim IP_EC04 = "192.168.11.4"
+        Dim IP_EC04 = My.Settings.Red_EC & "4"
         Dim Comando = "shutdown -m \\ec04 -r"
         Dim Forma As String
         Forma = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -301,7 +301,7 @@ Partial Public Class Ingreso_Alumnos_V3
         End Select
     End Sub
     Private Sub Menu_Encender_EC05_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Encender_EC05.Click
-        Dim IP_EC05 = "192.168.11.5"
+        Dim IP_EC05 = My.Settings.Red_EC & "5"
         Dim Comando = "wolcmd A4:1F:72:88:CF:8F 192.168.11.5 255.255.255.0 1"
         Dim Forma As String
         Forma = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -355,7 +355,7 @@ Partial Public Class Ingreso_Alumnos_V3
             Shell("cmd.exe /C" & Comando, AppWinStyle.MinimizedFocus)
             PBEC05.Image = PBECApagando1.Image
             ' This address must name the same computer as the host ec05 in the shutdown command.
-            If My.Computer.Network.Ping("192.168.11.05", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "05", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -381,7 +381,7 @@ Partial Public Class Ingreso_Alumnos_V3
         System.Threading.Thread.Sleep(3000)
     End Sub
     Private Sub Menu_Reiniciar_EC05_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Reiniciar_EC05.Click
-        Dim IP_EC05 = "192.168.11.5"
+        Dim IP_EC05 = My.Settings.Red_EC & "5"
         Dim Comando = "shutdown -m \\ec05 -r"
         Dim Forma As String
         Forma = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -454,7 +454,7 @@ Partial Public Class Ingreso_Alumnos_V3
         End Select
     End Sub
     Private Sub Menu_Encender_EC06_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Encender_EC06.Click
-        Dim IP_EC06 = "192.168.11.6"
+        Dim IP_EC06 = My.Settings.Red_EC & "6"
         Dim Comando = "wolcmd A4:1F:72:88:C8:06 192.168.11.6 255.255.255.0 1"
         Dim Forma As String
         Forma = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -509,7 +509,7 @@ Partial Public Class Ingreso_Alumnos_V3
             PBEC06.Image = PBECApagando1.Image
             ' The shutdown above targets ec06 by name, so it must resolve to this address for the
             ' ping result to mean anything.
-            If My.Computer.Network.Ping("192.168.11.6", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "6", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")

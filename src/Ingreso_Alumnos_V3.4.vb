@@ -36,7 +36,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
         ' This address must belong to the same PC as \\ec06 in Comando. The status check pings the
         ' address, not the host name.
-        IP_EC06 = "192.168.11.6"
+        IP_EC06 = My.Settings.Red_EC & "6"
         Comando = "shutdown -m \\ec06 -r"
 
         Respuesta = (MsgBox("Deseas Reiniciar el Equipo?", vbYesNo, "Si"))
@@ -147,7 +147,7 @@ Partial Public Class Ingreso_Alumnos_V3
         ' The MAC and address in this wolcmd line and IP_EC09 below must all belong to the same
         ' PC.
         Comando = "wolcmd A4:1F:72:87:BF:08 192.168.11.9 255.255.255.0 1"
-        IP_EC09 = "192.168.11.9"
+        IP_EC09 = My.Settings.Red_EC & "9"
         Respuesta = (MsgBox("Deseas Encender el Equipo?", vbYesNo, "Si"))
         If Respuesta = vbYes Then
             Shell("cmd.exe /C" & Comando, vbMinimizedFocus)
@@ -227,7 +227,7 @@ Partial Public Class Ingreso_Alumnos_V3
             PBEC09.Image = PBECApagando1.Image
             ' The ping runs right after Shell returns and waits at most 500 ms, so it tests the PC
             ' before the shutdown command has had time to act.
-            Dim result As Boolean = My.Computer.Network.Ping("192.168.11.9", 500)
+            Dim result As Boolean = My.Computer.Network.Ping(My.Settings.Red_EC & "9", 500)
             If result Then
                 MsgBox("Responde al Ping.")
             Else
@@ -265,7 +265,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim Respuesta As String
         Dim IP_EC09 As String
 
-        IP_EC09 = "192.168.11.9"
+        IP_EC09 = My.Settings.Red_EC & "9"
         ' After the restart command, the picture waits 3 s, shows Reiniciando, and then after
         ' another 3 s the network check sets the picture.
         Comando = "shutdown -m \\ec09 -r"
@@ -355,7 +355,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
         ' This MAC and address, and IP_EC10 below, must belong to EC10.
         Comando = "wolcmd A4:1F:72:88:BF:B1 192.168.11.10 255.255.255.0 1"
-        IP_EC10 = "192.168.11.10"
+        IP_EC10 = My.Settings.Red_EC & "10"
         Respuesta = (MsgBox("Deseas Encender el Equipo?", vbYesNo, "Si"))
         If Respuesta = vbYes Then
             Shell("cmd.exe /C" & Comando, vbMinimizedFocus)
@@ -421,7 +421,7 @@ Partial Public Class Ingreso_Alumnos_V3
             PBEC10.Image = PBECApagando1.Image
             ' As for EC09, the ping runs immediately with a 500 ms limit, and the picture ends as
             ' PBECApagada after 3 s.
-            Dim result As Boolean = My.Computer.Network.Ping("192.168.11.10", 500)
+            Dim result As Boolean = My.Computer.Network.Ping(My.Settings.Red_EC & "10", 500)
             If result Then
                 MsgBox("Responde al Ping.")
             Else
@@ -458,7 +458,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim Respuesta As String
         Dim IP_EC10 As String
 
-        IP_EC10 = "192.168.11.10"
+        IP_EC10 = My.Settings.Red_EC & "10"
         Comando = "shutdown -m \\ec10 -r"
 
         Respuesta = (MsgBox("Deseas Reiniciar el Equipo?", vbYesNo, "Si"))
@@ -544,7 +544,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
         ' This MAC and address, and IP_EC11 below, must belong to EC11.
         Comando = "wolcmd A4:1F:72:88:C8:FC 192.168.11.11 255.255.255.0 1"
-        IP_EC11 = "192.168.11.11"
+        IP_EC11 = My.Settings.Red_EC & "11"
 
         Respuesta = (MsgBox("Deseas Encender el Equipo?", vbYesNo, "Si"))
         If Respuesta = vbYes Then
@@ -613,7 +613,7 @@ Partial Public Class Ingreso_Alumnos_V3
             Shell("cmd.exe /C" & Comando, vbMinimizedFocus)
             PBEC11.Image = PBECApagando1.Image
 
-            Dim result As Boolean = My.Computer.Network.Ping("192.168.11.11", 500)
+            Dim result As Boolean = My.Computer.Network.Ping(My.Settings.Red_EC & "11", 500)
             If result Then
                 MsgBox("Responde al Ping.")
             Else

@@ -15,7 +15,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim IP_EC11 As String
         Dim Reiniciar_EC11 As String
         Dim respuesta As String
-        IP_EC11 = "192.168.11.11"
+        IP_EC11 = My.Settings.Red_EC & "11"
         Reiniciar_EC11 = "shutdown -m \\ec11 -r"
 
         ' Each Sleep blocks the UI thread, so the form does not repaint or respond for about 6
@@ -135,7 +135,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim IP_EC12 As String
         Dim Encender_EC12 As String
         Dim respuesta As String
-        IP_EC12 = "192.168.11.12"
+        IP_EC12 = My.Settings.Red_EC & "12"
         ' Wake-on-LAN targets the network card by MAC address, because a machine that is off has
         ' no IP that could answer.
         Encender_EC12 = "wolcmd  A4:1F:72:87:B9:79 192.168.11.12 255.255.255.0 1"
@@ -207,7 +207,7 @@ Partial Public Class Ingreso_Alumnos_V3
             PBEC12.Image = PBECApagando1.Image
             ' This ping runs right after Shell returns, so it tests the PC at the moment the
             ' command was launched, not after shutdown has completed.
-            If My.Computer.Network.Ping("192.168.11.12", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "12", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -246,7 +246,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim Reiniciar_EC12 As String
         Dim respuesta As String
 
-        IP_EC12 = "192.168.11.12"
+        IP_EC12 = My.Settings.Red_EC & "12"
         Reiniciar_EC12 = "shutdown -m \\ec12 -r"
         respuesta = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
         If respuesta = vbYes Then
@@ -340,7 +340,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim Encender_EC17 As String
         Dim respuesta As String
 
-        IP_EC17 = "192.168.11.17"
+        IP_EC17 = My.Settings.Red_EC & "17"
         ' This MAC is written with dashes while the others use colons. Each value must be the MAC
         ' of the PC at the IP on the same line.
         Encender_EC17 = "wolcmd f0-92-1c-ef-9d-ef 192.168.11.17 255.255.255.0 1"
@@ -403,7 +403,7 @@ Partial Public Class Ingreso_Alumnos_V3
             Shell("cmd.exe /C" & Apagar_EC17, AppWinStyle.MinimizedFocus)
             PBEC17.Image = PBECApagando1.Image
             ' Same single 500 ms ping right after launching the shutdown as for EC12.
-            If My.Computer.Network.Ping("192.168.11.17", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "17", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -439,7 +439,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim IP_EC17 As String
         Dim Reiniciar_EC17 As String
         Dim respuesta As String
-        IP_EC17 = "192.168.11.17"
+        IP_EC17 = My.Settings.Red_EC & "17"
         Reiniciar_EC17 = "shutdown -m \\ec17 -r"
 
         respuesta = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -533,7 +533,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim IP_EC18 As String
         Dim Encender_EC18 As String
         Dim respuesta As String
-        IP_EC18 = "192.168.11.18"
+        IP_EC18 = My.Settings.Red_EC & "18"
         ' The MAC must belong to the PC at 192.168.11.18.
         Encender_EC18 = "wolcmd f0:92:1c:f0:cb:04 192.168.11.18 255.255.255.0 1"
 
@@ -594,7 +594,7 @@ Partial Public Class Ingreso_Alumnos_V3
             Shell("cmd.exe /C" & Apagar_EC18, AppWinStyle.MinimizedFocus)
             PBEC18.Image = PBECApagando1.Image
             ' Same single 500 ms ping right after launching the shutdown as for EC12.
-            If My.Computer.Network.Ping("192.168.11.18", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "18", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -630,7 +630,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim IP_EC18 As String
         Dim Reiniciar_EC18 As String
         Dim respuesta As String
-        IP_EC18 = "192.168.11.18"
+        IP_EC18 = My.Settings.Red_EC & "18"
         Reiniciar_EC18 = "shutdown -m \\ec18 -r"
         respuesta = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
         If respuesta = vbYes Then

@@ -85,7 +85,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim IP As String
         Dim Respuesta5 As String
 
-        IP = "192.168.11.19"
+        IP = My.Settings.Red_EC & "19"
         Comando_EC19_2 = "wolcmd F0:92:1C:EC:7F:6F 192.168.11.19 255.255.255.0 1"
 
         Respuesta5 = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -169,7 +169,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
             ' The ping runs right after the shutdown command with a 500 ms timeout, so a station
             ' still shutting down usually answers.
-            If My.Computer.Network.Ping("192.168.11.19", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "19", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -210,7 +210,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim Respuesta5 As String
         Dim IP As String
 
-        IP = "192.168.11.19"
+        IP = My.Settings.Red_EC & "19"
         Comando_EC19 = "shutdown -m \\ec19 -r"
 
         Respuesta5 = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Ingreso_Alumnos_V3
     Inherits System.Windows.Forms.Form
 
@@ -1720,4 +1721,5 @@ Partial Class Ingreso_Alumnos_V3
 
     End Sub
 
+    Private components As System.ComponentModel.IContainer
 End Class

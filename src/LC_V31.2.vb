@@ -10,7 +10,7 @@ Partial Public Class LC_V31
     ''' </summary>
     Dim Adaptador As MySql.Data.MySqlClient.MySqlDataAdapter
     Dim Datos As DataSet
-    Dim Conexion As MySql.Data.MySqlClient.MySqlConnection
+    Dim Conexion As New MySql.Data.MySqlClient.MySqlConnection
 
     Dim Registra As MySql.Data.MySqlClient.MySqlCommand
 
@@ -131,7 +131,7 @@ Partial Public Class LC_V31
     Public Sub Verificar_Encendido_EC02()
         ' This blocks the UI thread for up to 500 ms. A reply shows the locked icon, and no reply
         ' shows the off icon.
-        If My.Computer.Network.Ping("192.168.10.2", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_LC & "2", 500) Then
             PBEC02.Image = PBECBloqueada.Image
         Else
             PBEC02.Image = PBECApagada.Image
@@ -139,7 +139,7 @@ Partial Public Class LC_V31
     End Sub
 
     Public Sub Verificar_Estado_de_Red_EC02()
-        If My.Computer.Network.Ping("192.168.10.2", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_LC & "2", 500) Then
             PBEC02.Image = PBECBloqueada.Image
         Else
             PBEC02.Image = PBECApagada.Image
@@ -155,7 +155,7 @@ Partial Public Class LC_V31
             ' Shell returns before the shutdown completes, so this ping can still get a reply from
             ' a PC that is shutting down.
             PBEC02.Image = PBECApagando1.Image
-            If My.Computer.Network.Ping("192.168.10.2", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_LC & "2", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -301,7 +301,7 @@ Partial Public Class LC_V31
 
 
     Public Sub Verificar_Encendido_EC03()
-        If My.Computer.Network.Ping("192.168.10.3", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_LC & "3", 500) Then
             PBEC03.Image = PBECBloqueada.Image
         Else
             PBEC03.Image = PBECApagada.Image
@@ -309,7 +309,7 @@ Partial Public Class LC_V31
     End Sub
 
     Public Sub Verificar_Estado_de_Red_EC03()
-        If My.Computer.Network.Ping("192.168.10.3", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_LC & "3", 500) Then
             PBEC03.Image = PBECBloqueada.Image
         Else
             PBEC03.Image = PBECApagada.Image
@@ -324,7 +324,7 @@ Partial Public Class LC_V31
             ' Shell does not wait, so this ping may still get a reply during shutdown.
             Shell("cmd.exe /C" + Apagar_EC03)
             PBEC03.Image = PBECApagando1.Image
-            If My.Computer.Network.Ping("192.168.10.3", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_LC & "3", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -466,7 +466,7 @@ Partial Public Class LC_V31
 
 
     Public Sub Verificar_Encendido_EC04()
-        If My.Computer.Network.Ping("192.168.10.4", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_LC & "4", 500) Then
             PBEC04.Image = PBECBloqueada.Image
         Else
             PBEC04.Image = PBECApagada.Image
@@ -474,7 +474,7 @@ Partial Public Class LC_V31
     End Sub
 
     Public Sub Verificar_Estado_de_Red_EC04()
-        If My.Computer.Network.Ping("192.168.10.4", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_LC & "4", 500) Then
             PBEC04.Image = PBECBloqueada.Image
         Else
             PBEC04.Image = PBECApagada.Image
@@ -490,7 +490,7 @@ Partial Public Class LC_V31
             ' reply.
             Shell("cmd.exe /C" + Apagar_EC04)
             PBEC04.Image = PBECApagando1.Image
-            If My.Computer.Network.Ping("192.168.10.4", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_LC & "4", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")

@@ -90,7 +90,7 @@ Partial Public Class LC_V31
         ' loads, and later queries throw inside their own handlers' Catch blocks.
         Try
 
-            Conexion.ConnectionString = "server=203.0.113.10;user=YOUR_USER;password=YOUR_PASSWORD;database=ca"
+            Conexion.ConnectionString = My.Settings.Conexion_ca
             Conexion.Open()
 
         Catch ex As Exception
@@ -188,7 +188,7 @@ Partial Public Class LC_V31
     Public Sub Verificar_Encendido_EC01()
         ' A station that answers is shown with the locked image. The same image stands for
         ' "reachable" in both checks.
-        If My.Computer.Network.Ping("192.168.10.1", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_LC & "1", 500) Then
             PBEC01.Image = PBECBloqueada.Image
         Else
 
@@ -197,7 +197,7 @@ Partial Public Class LC_V31
     End Sub
     Public Sub Verificar_Estado_de_Red_EC01()
 
-        If My.Computer.Network.Ping("192.168.10.1", 500) Then
+        If My.Computer.Network.Ping(My.Settings.Red_LC & "1", 500) Then
             PBEC01.Image = PBECBloqueada.Image
         Else
             PBEC01.Image = PBECApagada.Image
@@ -215,7 +215,7 @@ Partial Public Class LC_V31
             PBEC01.Image = PBECApagando1.Image
             ' This ping runs immediately after shutdown is sent, while the station usually still
             ' answers.
-            If My.Computer.Network.Ping("192.168.10.1", 500) Then
+            If My.Computer.Network.Ping(My.Settings.Red_LC & "1", 500) Then
 
                 MsgBox("Responde al Ping.")
 
@@ -280,6 +280,163 @@ Partial Public Class LC_V31
         End If
         Threading.Thread.Sleep(3000)
         Verificar_Estado_de_Red_EC01()
+    End Sub
+
+    ''' <summary>
+    ''' Pings the station Equipo ("04") with the lab's prefix and shows its picture PBECnn locked
+    ''' on a reply, off otherwise, as Verificar_Estado_de_Red_EC01 does.
+    ''' </summary>
+    Sub Verificar_Estado_de_Red(ByVal Equipo As String)
+        Dim Imagen As PictureBox = Controls("PBEC" & Equipo)
+        If My.Computer.Network.Ping(My.Settings.Red_LC & CInt(Equipo), 500) Then
+            Imagen.Image = PBECBloqueada.Image
+        Else
+            Imagen.Image = PBECApagada.Image
+        End If
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC05()
+        Verificar_Estado_de_Red("05")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC06()
+        Verificar_Estado_de_Red("06")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC07()
+        Verificar_Estado_de_Red("07")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC08()
+        Verificar_Estado_de_Red("08")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC09()
+        Verificar_Estado_de_Red("09")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC10()
+        Verificar_Estado_de_Red("10")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC11()
+        Verificar_Estado_de_Red("11")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC12()
+        Verificar_Estado_de_Red("12")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC13()
+        Verificar_Estado_de_Red("13")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC14()
+        Verificar_Estado_de_Red("14")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC15()
+        Verificar_Estado_de_Red("15")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC16()
+        Verificar_Estado_de_Red("16")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC17()
+        Verificar_Estado_de_Red("17")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC18()
+        Verificar_Estado_de_Red("18")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC19()
+        Verificar_Estado_de_Red("19")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC20()
+        Verificar_Estado_de_Red("20")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC21()
+        Verificar_Estado_de_Red("21")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC22()
+        Verificar_Estado_de_Red("22")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC23()
+        Verificar_Estado_de_Red("23")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC24()
+        Verificar_Estado_de_Red("24")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC25()
+        Verificar_Estado_de_Red("25")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC26()
+        Verificar_Estado_de_Red("26")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC27()
+        Verificar_Estado_de_Red("27")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC28()
+        Verificar_Estado_de_Red("28")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC29()
+        Verificar_Estado_de_Red("29")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC30()
+        Verificar_Estado_de_Red("30")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC31()
+        Verificar_Estado_de_Red("31")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC32()
+        Verificar_Estado_de_Red("32")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC33()
+        Verificar_Estado_de_Red("33")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC34()
+        Verificar_Estado_de_Red("34")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC35()
+        Verificar_Estado_de_Red("35")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC36()
+        Verificar_Estado_de_Red("36")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC37()
+        Verificar_Estado_de_Red("37")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC38()
+        Verificar_Estado_de_Red("38")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC39()
+        Verificar_Estado_de_Red("39")
+    End Sub
+
+    Sub Verificar_Estado_de_Red_EC40()
+        Verificar_Estado_de_Red("40")
     End Sub
 
 End Class
