@@ -364,7 +364,7 @@ Partial Public Class EC_V31
     End Sub
 
     '_________________________________CODIGO PARA EQUIPO 3
-    Private Sub Matricula_EC03_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub Matricula_EC03_KeyDown(sender As Object, e As KeyEventArgs) Handles Matricula_EC03.KeyDown
         ' These are the same steps as slot 01. The slot number here must agree with the "03" sent
         ' as id_pc_ec below.
         Dim Cambia_Estado As String = "UPDATE pcs_ec SET id_estado_pc=2 WHERE id_pc_ec=03" 'Manda el equipo a estar en reparto

@@ -76,7 +76,7 @@ Partial Public Class EC_V31
     'Registro de Matricula
     Private Sub Matricula_EC21_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Matricula_EC21.KeyDown
         ' Built before the key check, but it runs only after a successful insert.
-        Dim Ocupado As String = "UPDATE pcs_ec SET id_estado_pc=2 WHERE id_pc_ec=16"
+        Dim Ocupado As String = "UPDATE pcs_ec SET id_estado_pc=2 WHERE id_pc_ec=21"
         Dim Numerodeestado As New MySqlCommand(Ocupado, Conexion)
         ' A Byte holds 0 to 255, so a lookup returning more rows would overflow and end in the
         ' Catch. It stays 0 on empty input, which leads to the not-found message.

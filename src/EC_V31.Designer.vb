@@ -1604,7 +1604,7 @@ Partial Class EC_V31
         'PBEC07
         '
         Me.PBEC07.AccessibleName = ""
-        Me.PBEC07.ContextMenuStrip = Me.CMSEC11
+        Me.PBEC07.ContextMenuStrip = Me.CMSEC07
         Me.PBEC07.Image = My.Resources.Resources.Apagada
         Me.PBEC07.Location = New System.Drawing.Point(396, 78)
         Me.PBEC07.Name = "PBEC07"
@@ -1616,7 +1616,7 @@ Partial Class EC_V31
         'PBEC16
         '
         Me.PBEC16.AccessibleName = ""
-        Me.PBEC16.ContextMenuStrip = Me.CMSEC11
+        Me.PBEC16.ContextMenuStrip = Me.CMSEC16
         Me.PBEC16.Image = My.Resources.Resources.Apagada
         Me.PBEC16.Location = New System.Drawing.Point(452, 160)
         Me.PBEC16.Name = "PBEC16"
@@ -1628,7 +1628,7 @@ Partial Class EC_V31
         'PBEC13
         '
         Me.PBEC13.AccessibleName = ""
-        Me.PBEC13.ContextMenuStrip = Me.CMSEC11
+        Me.PBEC13.ContextMenuStrip = Me.CMSEC13
         Me.PBEC13.Image = My.Resources.Resources.Apagada
         Me.PBEC13.Location = New System.Drawing.Point(284, 160)
         Me.PBEC13.Name = "PBEC13"
@@ -1640,7 +1640,7 @@ Partial Class EC_V31
         'PBEC14
         '
         Me.PBEC14.AccessibleName = ""
-        Me.PBEC14.ContextMenuStrip = Me.CMSEC11
+        Me.PBEC14.ContextMenuStrip = Me.CMSEC14
         Me.PBEC14.Image = My.Resources.Resources.Apagada
         Me.PBEC14.Location = New System.Drawing.Point(340, 160)
         Me.PBEC14.Name = "PBEC14"
@@ -1652,7 +1652,7 @@ Partial Class EC_V31
         'PBEC15
         '
         Me.PBEC15.AccessibleName = ""
-        Me.PBEC15.ContextMenuStrip = Me.CMSEC11
+        Me.PBEC15.ContextMenuStrip = Me.CMSEC15
         Me.PBEC15.Image = My.Resources.Resources.Apagada
         Me.PBEC15.Location = New System.Drawing.Point(396, 160)
         Me.PBEC15.Name = "PBEC15"

@@ -91,6 +91,21 @@ Module Ayudante
         objeto.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objeto, {argumento})
     End Sub
 
+    ''' <summary>
+    ''' The item of a station's menu, reached as a user does by right-clicking its picture: the
+    ''' text box when Texto is Nothing, else the item with that caption.
+    ''' </summary>
+    Function Elemento(imagen As PictureBox, texto As String) As ToolStripItem
+        Return imagen.ContextMenuStrip.Items.Cast(Of ToolStripItem)().First(Function(i) If(texto Is Nothing, TypeOf i Is ToolStripTextBox, i.Text = texto))
+    End Function
+
+    ''' <summary>Types the matricula in the station's text box and presses Enter.</summary>
+    Function Registrar(imagen As PictureBox, matricula As String) As List(Of String)
+        Dim Caja = CType(Elemento(imagen, Nothing), ToolStripTextBox)
+        Caja.Text = matricula
+        Return Responder(Sub() Provocar(Caja, "OnKeyDown", New KeyEventArgs(Keys.Enter)))
+    End Function
+
     Sub Enter(caja As ToolStripTextBox)
         Provocar(caja, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
