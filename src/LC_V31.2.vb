@@ -41,7 +41,7 @@ Partial Public Class LC_V31
     Private Sub Matricula_EC02_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Matricula_EC02.KeyDown
         ' The command is built on every key press but runs only after a matched enrollment has
         ' been inserted.
-        Dim actualiza = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=01"
+        Dim actualiza = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=02"
         Dim act = New MySql.Data.MySqlClient.MySqlCommand(actualiza, Conexion)
 
 
@@ -77,7 +77,7 @@ Partial Public Class LC_V31
                         ' Entry and exit get the same timestamp when the visit is registered.
                         Registra.Parameters.AddWithValue("@hora_entrada", Date.Now)
                         Registra.Parameters.AddWithValue("@hora_salida", Date.Now)
-                        Registra.Parameters.AddWithValue("@id_pc_lc", "01")
+                        Registra.Parameters.AddWithValue("@id_pc_lc", "02")
 
 
                         ' The name is shown before the insert runs, so it stays visible even if
@@ -110,7 +110,7 @@ Partial Public Class LC_V31
     End Sub
 
 #Region "Reiniciar, Apagar, Encender, Instalar, Bloquear EC02"
-    Private Sub Menu_Encender_EC02_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Encender_EC02_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Encender_EC02.Click
         Dim Encender_EC02 = "wolcmd b0:22:7a:2d:89:40 192.168.10.2 255.255.255.0 1"
         Dim Servidor As String = "192.168.10.2"
         Dim Mensaje As String
@@ -146,7 +146,7 @@ Partial Public Class LC_V31
         End If
     End Sub
 
-    Private Sub Menu_Apagar_EC02_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Apagar_EC02_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Apagar_EC02.Click
         Dim Apagar_EC02 = "shutdown -m \\192.168.10.2 -s"
         Dim Mensaje As String
         Mensaje = MsgBox("Deseas Apagar el Equipo?", vbYesNo, "Si")
@@ -170,7 +170,7 @@ Partial Public Class LC_V31
         PBEC02.Image = PBECApagada.Image
     End Sub
 
-    Private Sub Menu_Bloquear_EC02_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Bloquear_EC02_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Bloquear_EC02.Click
         Dim Bloquear_EC02 = "psexec -accepteula -i 1 -s \\192.168.10.2 C:\Bloqueo.bat"
         Dim Mensaje As String
         Mensaje = MsgBox("Deseas Bloquear el Equipo?", vbYesNo, "Si")
@@ -187,7 +187,7 @@ Partial Public Class LC_V31
         End If
         System.Threading.Thread.Sleep(3000)
     End Sub
-    Private Sub Menu_Reiniciar_EC02_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Reiniciar_EC02_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Reiniciar_EC02.Click
         Dim Reiniciar_EC02 = "shutdown -m \\192.168.10.2 -r"
         Dim Servidor As String = "192.168.10.2"
         Dim Mensaje As String
@@ -205,7 +205,7 @@ Partial Public Class LC_V31
         ' A PC that still answers at this point shows the locked icon.
         Call Verificar_Estado_de_Red_EC02()
     End Sub
-    Private Sub Menu_Instalar_EC02_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Instalar_EC02_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Instalar_EC02.Click
         Dim Copiar_Instaladores_a_EC02 = "xcopy \\203.0.113.10\Instaladores \\192.168.10.2\Instaladores\ /s /e /c /k /y /d"
         Dim Instalar_en_EC02 = "PsExec.exe \\192.168.10.2 C:\Instaladores\Instalar.bat"
         Dim Mensaje As String
@@ -228,7 +228,7 @@ Partial Public Class LC_V31
     End Sub
 #End Region
     Private Sub Matricula_EC03_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Matricula_EC03.KeyDown
-        Dim actualiza = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=01"
+        Dim actualiza = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=03"
         Dim act = New MySql.Data.MySqlClient.MySqlCommand(actualiza, Conexion)
 
 
@@ -257,7 +257,7 @@ Partial Public Class LC_V31
                         Registra.Parameters.AddWithValue("@matricula", Matricula_EC03.Text)
                         Registra.Parameters.AddWithValue("@hora_entrada", Date.Now)
                         Registra.Parameters.AddWithValue("@hora_salida", Date.Now)
-                        Registra.Parameters.AddWithValue("@id_pc_lc", "01")
+                        Registra.Parameters.AddWithValue("@id_pc_lc", "03")
 
 
                         Nombre.Text = Datos.Tables("alumnos").Rows(0)("nombres")
@@ -284,7 +284,7 @@ Partial Public Class LC_V31
     End Sub
 
 #Region "Reiniciar, Apagar, Encender, Instalar, Bloquear EC03"
-    Private Sub Menu_Encender_EC03_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Encender_EC03_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Encender_EC03.Click
         Dim Encender_EC03 = "wolcmd b0:22:7a:2d:89:17 192.168.10.3 255.255.255.0 1"
         Dim Servidor As String = "192.168.10.3"
         Dim Mensaje As String
@@ -316,7 +316,7 @@ Partial Public Class LC_V31
         End If
     End Sub
 
-    Private Sub Menu_Apagar_EC03_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Apagar_EC03_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Apagar_EC03.Click
         Dim Apagar_EC03 = "shutdown -m \\192.168.10.3 -s"
         Dim Mensaje As String
         Mensaje = MsgBox("Deseas Apagar el Equipo?", vbYesNo, "Si")
@@ -338,7 +338,7 @@ Partial Public Class LC_V31
         PBEC03.Image = PBECApagada.Image
     End Sub
 
-    Private Sub Menu_Bloquear_EC03_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Bloquear_EC03_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Bloquear_EC03.Click
         Dim Bloquear_EC03 = "psexec -accepteula -i 1 -s \\192.168.10.3 C:\Bloqueo.bat"
         Dim Mensaje As String
         Mensaje = MsgBox("Deseas Bloquear el Equipo?", vbYesNo, "Si")
@@ -353,7 +353,7 @@ Partial Public Class LC_V31
         End If
         System.Threading.Thread.Sleep(3000)
     End Sub
-    Private Sub Menu_Reiniciar_EC03_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Reiniciar_EC03_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Reiniciar_EC03.Click
         Dim Reiniciar_EC03 = "shutdown -m \\192.168.10.3 -r"
         Dim Servidor As String = "192.168.10.3"
         Dim Mensaje As String
@@ -370,7 +370,7 @@ Partial Public Class LC_V31
         System.Threading.Thread.Sleep(3000)
         Call Verificar_Estado_de_Red_EC03()
     End Sub
-    Private Sub Menu_Instalar_EC03_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Instalar_EC03_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Instalar_EC03.Click
         Dim Copiar_Instaladores_a_EC03 = "xcopy \\203.0.113.10\Instaladores \\192.168.10.3\Instaladores\ /s /e /c /k /y /d"
         Dim Instalar_en_EC03 = "PsExec.exe \\192.168.10.3 C:\Instaladores\Instalar.bat"
         Dim Mensaje As String
@@ -393,7 +393,7 @@ Partial Public Class LC_V31
     End Sub
 #End Region
     Private Sub Matricula_EC04_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Matricula_EC04.KeyDown
-        Dim actualiza = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=01"
+        Dim actualiza = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=04"
         Dim act = New MySql.Data.MySqlClient.MySqlCommand(actualiza, Conexion)
 
 
@@ -422,7 +422,7 @@ Partial Public Class LC_V31
                         Registra.Parameters.AddWithValue("@matricula", Matricula_EC04.Text)
                         Registra.Parameters.AddWithValue("@hora_entrada", Date.Now)
                         Registra.Parameters.AddWithValue("@hora_salida", Date.Now)
-                        Registra.Parameters.AddWithValue("@id_pc_lc", "01")
+                        Registra.Parameters.AddWithValue("@id_pc_lc", "04")
 
 
                         Nombre.Text = Datos.Tables("alumnos").Rows(0)("nombres")
@@ -449,7 +449,7 @@ Partial Public Class LC_V31
     End Sub
 
 #Region "Reiniciar, Apagar, Encender, Instalar, Bloquear EC04"
-    Private Sub Menu_Encender_EC04_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Encender_EC04_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Encender_EC04.Click
         Dim Encender_EC04 = "wolcmd b0:22:7a:2d:88:4f 192.168.10.4 255.255.255.0 1"
         Dim Servidor As String = "192.168.10.4"
         Dim Mensaje As String
@@ -481,7 +481,7 @@ Partial Public Class LC_V31
         End If
     End Sub
 
-    Private Sub Menu_Apagar_EC04_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Apagar_EC04_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Apagar_EC04.Click
         Dim Apagar_EC04 = "shutdown -m \\192.168.10.4 -s"
         Dim Mensaje As String
         Mensaje = MsgBox("Deseas Apagar el Equipo?", vbYesNo, "Si")
@@ -504,7 +504,7 @@ Partial Public Class LC_V31
         PBEC04.Image = PBECApagada.Image
     End Sub
 
-    Private Sub Menu_Bloquear_EC04_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Bloquear_EC04_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Bloquear_EC04.Click
         Dim Bloquear_EC04 = "psexec -accepteula -i 1 -s \\192.168.10.4 C:\Bloqueo.bat"
         Dim Mensaje As String
         Mensaje = MsgBox("Deseas Bloquear el Equipo?", vbYesNo, "Si")
@@ -519,7 +519,7 @@ Partial Public Class LC_V31
         End If
         System.Threading.Thread.Sleep(3000)
     End Sub
-    Private Sub Menu_Reiniciar_EC04_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Reiniciar_EC04_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Reiniciar_EC04.Click
         Dim Reiniciar_EC04 = "shutdown -m \\192.168.10.4 -r"
         Dim Servidor As String = "192.168.10.4"
         Dim Mensaje As String
@@ -536,7 +536,7 @@ Partial Public Class LC_V31
         System.Threading.Thread.Sleep(3000)
         Call Verificar_Estado_de_Red_EC04()
     End Sub
-    Private Sub Menu_Instalar_EC04_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Menu_Instalar_EC04_Click(sender As System.Object, e As System.EventArgs) Handles Menu_Instalar_EC04.Click
         Dim Copiar_Instaladores_a_EC04 = "xcopy \\203.0.113.10\Instaladores \\192.168.10.4\Instaladores\ /s /e /c /k /y /d"
         Dim Instalar_en_EC04 = "PsExec.exe \\192.168.10.4 C:\Instaladores\Instalar.bat"
         Dim Mensaje As String

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class LC_V31
     Inherits System.Windows.Forms.Form
 
@@ -80,4 +81,56 @@ Partial Class LC_V31
     Friend WithEvents Menu_Reiniciar_EC18 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Menu_Instalar_EC18 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Menu_Matricula_EC19 As System.Windows.Forms.ToolStripMenuItem
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' The layout in its plainest form: the 40 stations in a grid of eight columns, each with its
+    ''' label, its picture PBECnn (Apagada) and its menu CMSECnn; the Nombre box and the state
+    ''' pictures, hidden, as EC_V31 has them.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim Etiquetas() As String = {"Label6", "Label7", "Label8", "Label5", "Label10", "Label11", "Label12", "Label9",
+            "Label3", "Label2", "Label1", "Label4", "Label14", "Label15", "Label16", "Label13",
+            "Label22", "Label23", "Label24", "Label21", "Label18", "Label19", "Label20", "Label17",
+            "Label39", "Label40", "Label41", "Label38", "LC29", "LC30", "Label37", "Label34",
+            "Label31", "Label32", "Label33", "Label30", "Label27", "Label28", "Label29", "Label26"}
+        For Equipo = 1 To 40
+            Dim N As String = Format(Equipo, "00")
+            Dim Menu_Equipo As ContextMenuStrip = Crear(New ContextMenuStrip(Me.components), "CMSEC" & N)
+            Menu_Equipo.Items.AddRange({Crear(New ToolStripMenuItem("Matricula"), "Menu_Matricula_EC" & N),
+                Crear(New ToolStripTextBox(), "Matricula_EC" & N),
+                Crear(New ToolStripMenuItem("Encender"), "Menu_Encender_EC" & N),
+                Crear(New ToolStripMenuItem("Apagar"), "Menu_Apagar_EC" & N),
+                Crear(New ToolStripMenuItem("Bloquear"), "Menu_Bloquear_EC" & N),
+                Crear(New ToolStripMenuItem("Reiniciar"), If(Equipo = 11, "Menu_Reinicar_EC11", "Menu_Reiniciar_EC" & N)),
+                Crear(New ToolStripMenuItem("Instalar"), "Menu_Instalar_EC" & N)})
+            Dim Posicion As New Point(12 + ((Equipo - 1) Mod 8) * 60, 12 + ((Equipo - 1) \ 8) * 82)
+            Me.Controls.Add(Crear(New Label With {.Text = "EC" & N, .AutoSize = True, .Location = Posicion}, Etiquetas(Equipo - 1)))
+            Me.Controls.Add(Crear(New PictureBox With {.Image = My.Resources.Resources.Apagada, .ContextMenuStrip = Menu_Equipo,
+                .Location = Posicion + New Size(0, 16), .Size = New Size(50, 50), .SizeMode = PictureBoxSizeMode.StretchImage}, "PBEC" & N))
+        Next
+        Me.Controls.Add(Crear(New TextBox With {.Visible = False}, "Nombre"))
+        For Each Estado In {New With {.Nombre = "PBECApagada", .Imagen = My.Resources.Resources.Apagada},
+                            New With {.Nombre = "PBECBloqueada", .Imagen = My.Resources.Resources.Bloqueada},
+                            New With {.Nombre = "PBECApagando1", .Imagen = My.Resources.Resources.Apagando},
+                            New With {.Nombre = "PBECApagando2", .Imagen = My.Resources.Resources.Apagando_2},
+                            New With {.Nombre = "PBECReiniciando", .Imagen = My.Resources.Resources.Reiniciando},
+                            New With {.Nombre = "PBECIniciando", .Imagen = My.Resources.Resources.Iniciando},
+                            New With {.Nombre = "PBECEncendiendo", .Imagen = My.Resources.Resources.Iniciando_2},
+                            New With {.Nombre = "PBECEncendida", .Imagen = My.Resources.Resources.Encendida}}
+            Me.Controls.Add(Crear(New PictureBox With {.Image = Estado.Imagen, .Visible = False}, Estado.Nombre))
+        Next
+        Me.ClientSize = New System.Drawing.Size(492, 420)
+        Me.Name = "LC_V31"
+        Me.Text = "LC V 3.1"
+    End Sub
+
+    ''' <summary>Names a new control or menu item and sets the form's declared field of that name.</summary>
+    Private Function Crear(ByVal Objeto As Object, ByVal Nombre As String) As Object
+        Objeto.Name = Nombre
+        Me.GetType().GetProperty(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(Me, Objeto, Nothing)
+        Return Objeto
+    End Function
 End Class
