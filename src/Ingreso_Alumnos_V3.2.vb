@@ -20,7 +20,7 @@ Partial Public Class Ingreso_Alumnos_V3
     Dim Conexion As New MySqlConnection ' conexion con la bd
     Dim Registra As MySqlCommand
     'Inicio del programa al ejecutarse el formulario
-    Private Sub Ingreso_Alumnos_V3_Load(sender As Object, e As EventArgs)
+    Private Sub Ingreso_Alumnos_V3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' These addresses are repeated as literals in each seat's menu handlers, so a changed
         ' address must be changed in both places.
         Dim IP_EC01 As String = My.Settings.Red_EC & "1"
@@ -471,7 +471,7 @@ Partial Public Class Ingreso_Alumnos_V3
         PBEC03.Image = PBECBloqueada.Image
     End Sub
 
-    Private Sub Matricula_EC03_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub Matricula_EC03_KeyDown(sender As Object, e As KeyEventArgs) Handles Matricula_EC03.KeyDown
         Dim ConexionActualizacion As String = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=03"
         Dim cmd As New MySqlCommand(ConexionActualizacion, Conexion)
         Select Case e.KeyData

@@ -261,7 +261,7 @@ Partial Public Class Ingreso_Alumnos_V3
         End If
     End Sub
     'EC05
-    Private Sub Matricula_EC05_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Matricula_EC05_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Matricula_EC05.KeyDown
         Dim Sql As String
         Dim SCA As String
         Dim BD As MySqlCommand

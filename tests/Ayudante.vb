@@ -106,8 +106,15 @@ Module Ayudante
         Return Responder(Sub() Provocar(Caja, "OnKeyDown", New KeyEventArgs(Keys.Enter)))
     End Function
 
-    Sub Enter(caja As ToolStripTextBox)
-        Provocar(caja, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-    End Sub
+    ''' <summary>
+    ''' Empties the station's picture, clicks its menu item with these answers and returns the
+    ''' stand-in's log.
+    ''' </summary>
+    Function Ordenar(imagen As PictureBox, texto As String, ParamArray respuestas() As String) As String()
+        Limpiar_Bitacora()
+        imagen.Image = Nothing
+        Responder(Sub() Elemento(imagen, texto).PerformClick(), respuestas)
+        Return Lineas(respuestas.Count(Function(r) r = "Yes"))
+    End Function
 
 End Module

@@ -13,7 +13,6 @@ Public MustInherit Class Laboratorio_Pruebas
         Me.Pantalla = pantalla : Me.Red = red : Me.Laboratorio = laboratorio : Me.Instaladores = instaladores : Me.PsExec = psexec
         Me.Original = original : Me.Nueva = nueva
         Assert.Empty(Responder(AddressOf pantalla.Show))
-        Limpiar_Bitacora()
     End Sub
 
     Sub Dispose() Implements IDisposable.Dispose
@@ -24,12 +23,8 @@ Public MustInherit Class Laboratorio_Pruebas
         Return Pantalla.Controls(If(TypeOf equipo Is String, equipo, "PBEC" & Format(equipo, "00")))
     End Function
 
-    ''' <summary>Clicks the station's menu item with these answers; returns the stand-in's log.</summary>
-    Protected Function Ordenar(equipo As Integer, texto As String, ParamArray respuestas() As String) As String()
-        Limpiar_Bitacora()
-        Imagen(equipo).Image = Nothing
-        Responder(Sub() Elemento(Imagen(equipo), texto).PerformClick(), respuestas)
-        Return Lineas(respuestas.Count(Function(r) r = "Yes"))
+    Private Function Ordenar(equipo As Integer, texto As String, ParamArray respuestas() As String) As String()
+        Return Ayudante.Ordenar(Imagen(equipo), texto, respuestas)
     End Function
 
     <Fact>
