@@ -258,7 +258,7 @@ Partial Public Class EC_V2
         Me.Hide()
     End Sub
 
-    Private Sub EC_V2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub EC_V2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         EC_V22.Show()
     End Sub
 End Class

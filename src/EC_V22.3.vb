@@ -8,7 +8,7 @@ Partial Public Class EC_V22
     Private Sub Apagar_EC09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Apagar_EC09.Click
         Dim strLog, strShrCmd, resp1A As String
 
-        strShrCmd = "shutdown -m \\" & "ec11 " & "-s" ' Comando para Apagar
+        strShrCmd = "shutdown -m \\" & "ec09 " & "-s" ' Comando para Apagar
         resp1A = MsgBox("Deseas Apagar el Equipo?", MsgBoxStyle.YesNo, "Si")
 
         If resp1A = vbYes Then

@@ -7,7 +7,7 @@ Public Class Arranque
         AddHandler Reloj.Tick,
             Sub()
                 Reloj.Stop()
-                Dim Principal = Application.OpenForms(0)
+                Dim Principal = Control_de_Accesos.My.MyProject.Application.ApplicationContext.MainForm
                 Abierta = Principal.GetType().Name
                 Principal.Close()
             End Sub

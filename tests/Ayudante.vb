@@ -106,15 +106,22 @@ Module Ayudante
         Return Responder(Sub() Provocar(Caja, "OnKeyDown", New KeyEventArgs(Keys.Enter)))
     End Function
 
-    ''' <summary>
-    ''' Empties the station's picture, clicks its menu item with these answers and returns the
-    ''' stand-in's log.
-    ''' </summary>
-    Function Ordenar(imagen As PictureBox, texto As String, ParamArray respuestas() As String) As String()
+    ''' <summary>Clicks a button or menu item with these answers; returns the stand-in's log.</summary>
+    Function Pulsar(elemento As Object, ParamArray respuestas() As String) As String()
         Limpiar_Bitacora()
-        imagen.Image = Nothing
-        Responder(Sub() Elemento(imagen, texto).PerformClick(), respuestas)
+        Responder(Sub() elemento.PerformClick(), respuestas)
         Return Lineas(respuestas.Count(Function(r) r = "Yes"))
+    End Function
+
+    ''' <summary>Empties the station's picture, then clicks its menu item with these answers.</summary>
+    Function Ordenar(imagen As PictureBox, texto As String, ParamArray respuestas() As String) As String()
+        imagen.Image = Nothing
+        Return Pulsar(Elemento(imagen, texto), respuestas)
+    End Function
+
+    ''' <summary>A form's control or menu item, or one of the program's default forms, by name.</summary>
+    Function Campo(objeto As Object, nombre As String) As Object
+        Return objeto.GetType().GetProperty(nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(objeto)
     End Function
 
 End Module
