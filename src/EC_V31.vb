@@ -89,134 +89,84 @@ Partial Public Class EC_V31
         End Try
     End Sub
 
-    ''' <summary>The picture PBECnn of station Equipo.</summary>
-    Function Imagen(ByVal Equipo As Integer) As PictureBox
-        Return Controls("PBEC" & Format(Equipo, "00"))
-    End Function
-
-    ''' <summary>
-    ''' Pings station Equipo with the lab's prefix and shows its picture locked on a reply, off
-    ''' otherwise, as Verificar_Estado_de_Red_EC01 does.
-    ''' </summary>
-    Sub Verificar_Estado_de_Red(ByVal Equipo As Integer)
-        If My.Computer.Network.Ping(My.Settings.Red_EC & Equipo, 500) Then
-            Imagen(Equipo).Image = PBECBloqueada.Image
-        Else
-            Imagen(Equipo).Image = PBECApagada.Image
-        End If
-    End Sub
+    ReadOnly Estaciones As New Laboratorio(Me, "ec", "192.168.11.", "\\203.0.113.42\Instaladores", "C:\Windows\System32\PsExec.exe", "Deseas Realizar la Copia los Archivos?")
 
     Sub Verificar_Estado_de_Red_EC04()
-        Verificar_Estado_de_Red(4)
+        Estaciones.Verificar_Estado_de_Red(4)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC05()
-        Verificar_Estado_de_Red(5)
+        Estaciones.Verificar_Estado_de_Red(5)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC06()
-        Verificar_Estado_de_Red(6)
+        Estaciones.Verificar_Estado_de_Red(6)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC07()
-        Verificar_Estado_de_Red(7)
+        Estaciones.Verificar_Estado_de_Red(7)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC08()
-        Verificar_Estado_de_Red(8)
+        Estaciones.Verificar_Estado_de_Red(8)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC09()
-        Verificar_Estado_de_Red(9)
+        Estaciones.Verificar_Estado_de_Red(9)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC10()
-        Verificar_Estado_de_Red(10)
+        Estaciones.Verificar_Estado_de_Red(10)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC11()
-        Verificar_Estado_de_Red(11)
+        Estaciones.Verificar_Estado_de_Red(11)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC12()
-        Verificar_Estado_de_Red(12)
+        Estaciones.Verificar_Estado_de_Red(12)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC13()
-        Verificar_Estado_de_Red(13)
+        Estaciones.Verificar_Estado_de_Red(13)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC14()
-        Verificar_Estado_de_Red(14)
+        Estaciones.Verificar_Estado_de_Red(14)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC15()
-        Verificar_Estado_de_Red(15)
+        Estaciones.Verificar_Estado_de_Red(15)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC16()
-        Verificar_Estado_de_Red(16)
+        Estaciones.Verificar_Estado_de_Red(16)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC17()
-        Verificar_Estado_de_Red(17)
+        Estaciones.Verificar_Estado_de_Red(17)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC18()
-        Verificar_Estado_de_Red(18)
+        Estaciones.Verificar_Estado_de_Red(18)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC19()
-        Verificar_Estado_de_Red(19)
+        Estaciones.Verificar_Estado_de_Red(19)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC20()
-        Verificar_Estado_de_Red(20)
+        Estaciones.Verificar_Estado_de_Red(20)
     End Sub
 
-    ''' <summary>
-    ''' The stations that have no code of their own: each job is EC01's, for the station whose
-    ''' number ends the name of the text box or menu item.
-    ''' </summary>
+    ''' <summary>The stations that have no code of their own: Laboratorio does each job.</summary>
     Private Sub Matricula_KeyDown(sender As Object, e As KeyEventArgs) Handles Matricula_EC05.KeyDown, Matricula_EC06.KeyDown, Matricula_EC07.KeyDown, _
             Matricula_EC08.KeyDown, Matricula_EC09.KeyDown, Matricula_EC10.KeyDown, _
             Matricula_EC11.KeyDown, Matricula_EC12.KeyDown, Matricula_EC13.KeyDown, _
             Matricula_EC14.KeyDown, Matricula_EC15.KeyDown, Matricula_EC16.KeyDown, _
             Matricula_EC17.KeyDown, Matricula_EC18.KeyDown, Matricula_EC19.KeyDown, _
             Matricula_EC20.KeyDown
-        Dim Caja As ToolStripTextBox = sender
-        Dim instruccion_Estado As New MySqlCommand("UPDATE pcs_ec SET id_estado_pc=2 WHERE id_pc_ec=@id_pc_ec", Conexion)
-        instruccion_Estado.Parameters.AddWithValue("@id_pc_ec", Strings.Right(Caja.Name, 2))
-        Select Case e.KeyData
-            Case Keys.Enter
-                Dim Coincidencias As Byte
-                Try
-                    If Caja.Text <> "" Then
-                        Adaptador = New MySqlDataAdapter("SELECT * FROM alumnos WHERE matricula=@matricula", Conexion)
-                        Adaptador.SelectCommand.Parameters.AddWithValue("@matricula", Caja.Text)
-                        Datos = New DataSet
-                        Adaptador.Fill(Datos, "alumnos")
-                        Coincidencias = Datos.Tables("alumnos").Rows.Count
-                    End If
-                    If Coincidencias <> 0 Then
-                        Caja.Text = Datos.Tables("alumnos").Rows(0).Item("matricula")
-                        Registra = New MySqlCommand("INSERT INTO registros_ec(matricula,hora_entrada,hora_salida,id_pc_ec)" & vbCr & "VALUES(@matricula,@hora_entrada,@hora_salida,@id_pc_ec)", Conexion)
-                        Registra.Parameters.AddWithValue("@matricula", Caja.Text)
-                        Registra.Parameters.AddWithValue("@hora_entrada", DateTime.Now)
-                        Registra.Parameters.AddWithValue("@hora_salida", DateTime.Now)
-                        Registra.Parameters.AddWithValue("@id_pc_ec", Strings.Right(Caja.Name, 2))
-                        Nombre.Text = Datos.Tables("alumnos").Rows(0).Item("nombres")
-                        Registra.ExecuteNonQuery()
-                        instruccion_Estado.ExecuteNonQuery()
-                        MsgBox("Matricula Registrada  " + Nombre.Text, vbInformation, "Aviso")
-                    Else
-                        MsgBox("Matricula no encontrada")
-                    End If
-                Catch ex As Exception
-                    MsgBox(ex.Message)
-                End Try
-                Caja.Text = ""
-        End Select
+        If e.KeyData = Keys.Enter Then Estaciones.Registrar(sender, Conexion)
     End Sub
 
     Private Sub Menu_Encender_Click(sender As Object, e As EventArgs) Handles Menu_Encender_EC04.Click, Menu_Encender_EC05.Click, Menu_Encender_EC06.Click, _
@@ -225,10 +175,7 @@ Partial Public Class EC_V31
             Menu_Encender_EC13.Click, Menu_Encender_EC14.Click, Menu_Encender_EC15.Click, _
             Menu_Encender_EC16.Click, Menu_Encender_EC17.Click, Menu_Encender_EC18.Click, _
             Menu_Encender_EC19.Click, Menu_Encender_EC20.Click
-        Dim Equipo As Integer = Strings.Right(sender.Name, 2)
-        If MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /Cwolcmd " & My.Settings.MAC_EC.Split(",")(Equipo - 1) & " 192.168.11." & Equipo & " 255.255.255.0 1", AppWinStyle.MinimizedFocus, False, -1)
-        Verificar_Estado_de_Red(Equipo)
+        Estaciones.Encender(sender)
     End Sub
 
     Private Sub Menu_Apagar_Click(sender As Object, e As EventArgs) Handles Menu_Apagar_EC04.Click, Menu_Apagar_EC05.Click, Menu_Apagar_EC06.Click, _
@@ -237,18 +184,7 @@ Partial Public Class EC_V31
             Menu_Apagar_EC13.Click, Menu_Apagar_EC14.Click, Menu_Apagar_EC15.Click, _
             Menu_Apagar_EC16.Click, Menu_Apagar_EC17.Click, Menu_Apagar_EC18.Click, _
             Menu_Apagar_EC19.Click, Menu_Apagar_EC20.Click
-        Dim Equipo As Integer = Strings.Right(sender.Name, 2)
-        If MsgBox("Deseas Apagar el Equipo?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /Cshutdown -m \\192.168.11." & Equipo & " -s", AppWinStyle.MinimizedFocus, False, -1)
-        Imagen(Equipo).Image = PBECApagando1.Image
-        If My.Computer.Network.Ping(My.Settings.Red_EC & Equipo, 500) Then
-            MsgBox("Responde al Ping.")
-        Else
-            MsgBox("No Responde al Ping.")
-            Imagen(Equipo).Image = PBECApagada.Image
-        End If
-        Threading.Thread.Sleep(3000)
-        Imagen(Equipo).Image = PBECApagada.Image
+        Estaciones.Apagar(sender)
     End Sub
 
     Private Sub Menu_Bloquear_Click(sender As Object, e As EventArgs) Handles Menu_Bloquear_EC04.Click, Menu_Bloquear_EC05.Click, Menu_Bloquear_EC06.Click, _
@@ -257,12 +193,7 @@ Partial Public Class EC_V31
             Menu_Bloquear_EC13.Click, Menu_Bloquear_EC14.Click, Menu_Bloquear_EC15.Click, _
             Menu_Bloquear_EC16.Click, Menu_Bloquear_EC17.Click, Menu_Bloquear_EC18.Click, _
             Menu_Bloquear_EC19.Click
-        Dim Equipo As Integer = Strings.Right(sender.Name, 2)
-        If MsgBox("Deseas Bloquear el Equipo?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /c psexec -accepteula -i 1 -s \\192.168.11." & Equipo & " C:\Bloqueo.bat ", AppWinStyle.MinimizedFocus, False, -1)
-        Threading.Thread.Sleep(3000)
-        Imagen(Equipo).Image = PBECBloqueada.Image
-        Threading.Thread.Sleep(3000)
+        Estaciones.Bloquear(sender)
     End Sub
 
     Private Sub Menu_Reiniciar_Click(sender As Object, e As EventArgs) Handles Menu_Reiniciar_EC04.Click, Menu_Reiniciar_EC05.Click, Menu_Reiniciar_EC06.Click, _
@@ -271,13 +202,7 @@ Partial Public Class EC_V31
             Menu_Reiniciar_EC14.Click, Menu_Reiniciar_EC15.Click, Menu_Reiniciar_EC16.Click, _
             Menu_Reiniciar_EC17.Click, Menu_Reiniciar_EC18.Click, Menu_Reiniciar_EC19.Click, _
             Menu_Reinicar_EC11.Click
-        Dim Equipo As Integer = Strings.Right(sender.Name, 2)
-        If MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /C shutdown -m \\192.168.11." & Equipo & " -r", AppWinStyle.MinimizedFocus, False, -1)
-        Threading.Thread.Sleep(3000)
-        Imagen(Equipo).Image = PBECReiniciando.Image
-        Threading.Thread.Sleep(3000)
-        Verificar_Estado_de_Red(Equipo)
+        Estaciones.Reiniciar(sender)
     End Sub
 
     Private Sub Menu_Instalar_Click(sender As Object, e As EventArgs) Handles Menu_Instalar_EC04.Click, Menu_Instalar_EC05.Click, Menu_Instalar_EC06.Click, _
@@ -286,11 +211,7 @@ Partial Public Class EC_V31
             Menu_Instalar_EC13.Click, Menu_Instalar_EC14.Click, Menu_Instalar_EC15.Click, _
             Menu_Instalar_EC16.Click, Menu_Instalar_EC17.Click, Menu_Instalar_EC18.Click, _
             Menu_Instalar_EC19.Click
-        Dim Equipo As Integer = Strings.Right(sender.Name, 2)
-        If MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /C xcopy \\203.0.113.42\Instaladores \\192.168.11." & Equipo & "\Instaladores\ /s /e /c /k /y /d", AppWinStyle.MinimizedFocus, False, -1)
-        If MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /C C:\Windows\System32\PsExec.exe \\192.168.11." & Equipo & " C:\Instaladores\Instalar.bat", AppWinStyle.MinimizedFocus, False, -1)
+        Estaciones.Instalar(sender)
     End Sub
 
 End Class

@@ -282,171 +282,153 @@ Partial Public Class LC_V31
         Verificar_Estado_de_Red_EC01()
     End Sub
 
-    ''' <summary>The picture PBECnn of station Equipo.</summary>
-    Function Imagen(ByVal Equipo As Integer) As PictureBox
-        Return Controls("PBEC" & Format(Equipo, "00"))
-    End Function
-
-    ''' <summary>
-    ''' Pings station Equipo with the lab's prefix and shows its picture locked on a reply, off
-    ''' otherwise, as Verificar_Estado_de_Red_LC01 does.
-    ''' </summary>
-    Sub Verificar_Estado_de_Red(ByVal Equipo As Integer)
-        If My.Computer.Network.Ping(My.Settings.Red_LC & Equipo, 500) Then
-            Imagen(Equipo).Image = PBECBloqueada.Image
-        Else
-            Imagen(Equipo).Image = PBECApagada.Image
-        End If
-    End Sub
+    ReadOnly Estaciones As New Laboratorio(Me, "lc", "192.168.10.", "\\203.0.113.10\Instaladores", "PsExec.exe", "Deseas Realizar la Copia de los Archivos?")
 
     Sub Verificar_Estado_de_Red_EC05()
-        Verificar_Estado_de_Red(5)
+        Estaciones.Verificar_Estado_de_Red(5)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC06()
-        Verificar_Estado_de_Red(6)
+        Estaciones.Verificar_Estado_de_Red(6)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC07()
-        Verificar_Estado_de_Red(7)
+        Estaciones.Verificar_Estado_de_Red(7)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC08()
-        Verificar_Estado_de_Red(8)
+        Estaciones.Verificar_Estado_de_Red(8)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC09()
-        Verificar_Estado_de_Red(9)
+        Estaciones.Verificar_Estado_de_Red(9)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC10()
-        Verificar_Estado_de_Red(10)
+        Estaciones.Verificar_Estado_de_Red(10)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC11()
-        Verificar_Estado_de_Red(11)
+        Estaciones.Verificar_Estado_de_Red(11)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC12()
-        Verificar_Estado_de_Red(12)
+        Estaciones.Verificar_Estado_de_Red(12)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC13()
-        Verificar_Estado_de_Red(13)
+        Estaciones.Verificar_Estado_de_Red(13)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC14()
-        Verificar_Estado_de_Red(14)
+        Estaciones.Verificar_Estado_de_Red(14)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC15()
-        Verificar_Estado_de_Red(15)
+        Estaciones.Verificar_Estado_de_Red(15)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC16()
-        Verificar_Estado_de_Red(16)
+        Estaciones.Verificar_Estado_de_Red(16)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC17()
-        Verificar_Estado_de_Red(17)
+        Estaciones.Verificar_Estado_de_Red(17)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC18()
-        Verificar_Estado_de_Red(18)
+        Estaciones.Verificar_Estado_de_Red(18)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC19()
-        Verificar_Estado_de_Red(19)
+        Estaciones.Verificar_Estado_de_Red(19)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC20()
-        Verificar_Estado_de_Red(20)
+        Estaciones.Verificar_Estado_de_Red(20)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC21()
-        Verificar_Estado_de_Red(21)
+        Estaciones.Verificar_Estado_de_Red(21)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC22()
-        Verificar_Estado_de_Red(22)
+        Estaciones.Verificar_Estado_de_Red(22)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC23()
-        Verificar_Estado_de_Red(23)
+        Estaciones.Verificar_Estado_de_Red(23)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC24()
-        Verificar_Estado_de_Red(24)
+        Estaciones.Verificar_Estado_de_Red(24)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC25()
-        Verificar_Estado_de_Red(25)
+        Estaciones.Verificar_Estado_de_Red(25)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC26()
-        Verificar_Estado_de_Red(26)
+        Estaciones.Verificar_Estado_de_Red(26)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC27()
-        Verificar_Estado_de_Red(27)
+        Estaciones.Verificar_Estado_de_Red(27)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC28()
-        Verificar_Estado_de_Red(28)
+        Estaciones.Verificar_Estado_de_Red(28)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC29()
-        Verificar_Estado_de_Red(29)
+        Estaciones.Verificar_Estado_de_Red(29)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC30()
-        Verificar_Estado_de_Red(30)
+        Estaciones.Verificar_Estado_de_Red(30)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC31()
-        Verificar_Estado_de_Red(31)
+        Estaciones.Verificar_Estado_de_Red(31)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC32()
-        Verificar_Estado_de_Red(32)
+        Estaciones.Verificar_Estado_de_Red(32)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC33()
-        Verificar_Estado_de_Red(33)
+        Estaciones.Verificar_Estado_de_Red(33)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC34()
-        Verificar_Estado_de_Red(34)
+        Estaciones.Verificar_Estado_de_Red(34)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC35()
-        Verificar_Estado_de_Red(35)
+        Estaciones.Verificar_Estado_de_Red(35)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC36()
-        Verificar_Estado_de_Red(36)
+        Estaciones.Verificar_Estado_de_Red(36)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC37()
-        Verificar_Estado_de_Red(37)
+        Estaciones.Verificar_Estado_de_Red(37)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC38()
-        Verificar_Estado_de_Red(38)
+        Estaciones.Verificar_Estado_de_Red(38)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC39()
-        Verificar_Estado_de_Red(39)
+        Estaciones.Verificar_Estado_de_Red(39)
     End Sub
 
     Sub Verificar_Estado_de_Red_EC40()
-        Verificar_Estado_de_Red(40)
+        Estaciones.Verificar_Estado_de_Red(40)
     End Sub
 
-    ''' <summary>
-    ''' The stations that have no code of their own: each job is EC01's, for the station whose
-    ''' number ends the name of the text box or menu item.
-    ''' </summary>
+    ''' <summary>The stations that have no code of their own: Laboratorio does each job.</summary>
     Private Sub Matricula_KeyDown(sender As Object, e As KeyEventArgs) Handles Matricula_EC05.KeyDown, Matricula_EC06.KeyDown, Matricula_EC07.KeyDown, _
             Matricula_EC08.KeyDown, Matricula_EC09.KeyDown, Matricula_EC10.KeyDown, _
             Matricula_EC11.KeyDown, Matricula_EC12.KeyDown, Matricula_EC13.KeyDown, _
@@ -459,39 +441,7 @@ Partial Public Class LC_V31
             Matricula_EC32.KeyDown, Matricula_EC33.KeyDown, Matricula_EC34.KeyDown, _
             Matricula_EC35.KeyDown, Matricula_EC36.KeyDown, Matricula_EC37.KeyDown, _
             Matricula_EC38.KeyDown, Matricula_EC39.KeyDown, Matricula_EC40.KeyDown
-        Dim Caja As ToolStripTextBox = sender
-        Dim instruccion_Estado As New MySqlCommand("UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=@id_pc_lc", Conexion)
-        instruccion_Estado.Parameters.AddWithValue("@id_pc_lc", Strings.Right(Caja.Name, 2))
-        Select Case e.KeyData
-            Case Keys.Enter
-                Dim Coincidencias As Byte
-                Try
-                    If Caja.Text <> "" Then
-                        Adaptador = New MySqlDataAdapter("SELECT * FROM alumnos WHERE matricula=@matricula", Conexion)
-                        Adaptador.SelectCommand.Parameters.AddWithValue("@matricula", Caja.Text)
-                        Datos = New DataSet
-                        Adaptador.Fill(Datos, "alumnos")
-                        Coincidencias = Datos.Tables("alumnos").Rows.Count
-                    End If
-                    If Coincidencias <> 0 Then
-                        Caja.Text = Datos.Tables("alumnos").Rows(0).Item("matricula")
-                        Registra = New MySqlCommand("INSERT INTO registros_lc(matricula,hora_entrada,hora_salida,id_pc_lc)" & vbCr & "VALUES(@matricula,@hora_entrada,@hora_salida,@id_pc_lc)", Conexion)
-                        Registra.Parameters.AddWithValue("@matricula", Caja.Text)
-                        Registra.Parameters.AddWithValue("@hora_entrada", DateTime.Now)
-                        Registra.Parameters.AddWithValue("@hora_salida", DateTime.Now)
-                        Registra.Parameters.AddWithValue("@id_pc_lc", Strings.Right(Caja.Name, 2))
-                        Nombre.Text = Datos.Tables("alumnos").Rows(0).Item("nombres")
-                        Registra.ExecuteNonQuery()
-                        instruccion_Estado.ExecuteNonQuery()
-                        MsgBox("Matricula Registrada  " + Nombre.Text, vbInformation, "Aviso")
-                    Else
-                        MsgBox("Matricula no encontrada")
-                    End If
-                Catch ex As Exception
-                    MsgBox(ex.Message)
-                End Try
-                Caja.Text = ""
-        End Select
+        If e.KeyData = Keys.Enter Then Estaciones.Registrar(sender, Conexion)
     End Sub
 
     Private Sub Menu_Encender_Click(sender As Object, e As EventArgs) Handles Menu_Encender_EC05.Click, Menu_Encender_EC06.Click, Menu_Encender_EC07.Click, _
@@ -506,10 +456,7 @@ Partial Public Class LC_V31
             Menu_Encender_EC32.Click, Menu_Encender_EC33.Click, Menu_Encender_EC34.Click, _
             Menu_Encender_EC35.Click, Menu_Encender_EC36.Click, Menu_Encender_EC37.Click, _
             Menu_Encender_EC38.Click, Menu_Encender_EC39.Click, Menu_Encender_EC40.Click
-        Dim Equipo As Integer = Strings.Right(sender.Name, 2)
-        If MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /Cwolcmd " & My.Settings.MAC_LC.Split(",")(Equipo - 1) & " 192.168.10." & Equipo & " 255.255.255.0 1", AppWinStyle.MinimizedFocus, False, -1)
-        Verificar_Estado_de_Red(Equipo)
+        Estaciones.Encender(sender)
     End Sub
 
     Private Sub Menu_Apagar_Click(sender As Object, e As EventArgs) Handles Menu_Apagar_EC05.Click, Menu_Apagar_EC06.Click, Menu_Apagar_EC07.Click, _
@@ -524,18 +471,7 @@ Partial Public Class LC_V31
             Menu_Apagar_EC32.Click, Menu_Apagar_EC33.Click, Menu_Apagar_EC34.Click, _
             Menu_Apagar_EC35.Click, Menu_Apagar_EC36.Click, Menu_Apagar_EC37.Click, _
             Menu_Apagar_EC38.Click, Menu_Apagar_EC39.Click, Menu_Apagar_EC40.Click
-        Dim Equipo As Integer = Strings.Right(sender.Name, 2)
-        If MsgBox("Deseas Apagar el Equipo?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /Cshutdown -m \\192.168.10." & Equipo & " -s", AppWinStyle.MinimizedFocus, False, -1)
-        Imagen(Equipo).Image = PBECApagando1.Image
-        If My.Computer.Network.Ping(My.Settings.Red_LC & Equipo, 500) Then
-            MsgBox("Responde al Ping.")
-        Else
-            MsgBox("No Responde al Ping.")
-            Imagen(Equipo).Image = PBECApagada.Image
-        End If
-        Threading.Thread.Sleep(3000)
-        Imagen(Equipo).Image = PBECApagada.Image
+        Estaciones.Apagar(sender)
     End Sub
 
     Private Sub Menu_Bloquear_Click(sender As Object, e As EventArgs) Handles Menu_Bloquear_EC05.Click, Menu_Bloquear_EC06.Click, Menu_Bloquear_EC07.Click, _
@@ -550,12 +486,7 @@ Partial Public Class LC_V31
             Menu_Bloquear_EC32.Click, Menu_Bloquear_EC33.Click, Menu_Bloquear_EC34.Click, _
             Menu_Bloquear_EC35.Click, Menu_Bloquear_EC36.Click, Menu_Bloquear_EC37.Click, _
             Menu_Bloquear_EC38.Click, Menu_Bloquear_EC39.Click, Menu_Bloquear_EC40.Click
-        Dim Equipo As Integer = Strings.Right(sender.Name, 2)
-        If MsgBox("Deseas Bloquear el Equipo?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /c psexec -accepteula -i 1 -s \\192.168.10." & Equipo & " C:\Bloqueo.bat ", AppWinStyle.MinimizedFocus, False, -1)
-        Threading.Thread.Sleep(3000)
-        Imagen(Equipo).Image = PBECBloqueada.Image
-        Threading.Thread.Sleep(3000)
+        Estaciones.Bloquear(sender)
     End Sub
 
     Private Sub Menu_Reiniciar_Click(sender As Object, e As EventArgs) Handles Menu_Reiniciar_EC05.Click, Menu_Reiniciar_EC06.Click, Menu_Reiniciar_EC07.Click, _
@@ -570,13 +501,7 @@ Partial Public Class LC_V31
             Menu_Reiniciar_EC33.Click, Menu_Reiniciar_EC34.Click, Menu_Reiniciar_EC35.Click, _
             Menu_Reiniciar_EC36.Click, Menu_Reiniciar_EC37.Click, Menu_Reiniciar_EC38.Click, _
             Menu_Reiniciar_EC39.Click, Menu_Reiniciar_EC40.Click, Menu_Reinicar_EC11.Click
-        Dim Equipo As Integer = Strings.Right(sender.Name, 2)
-        If MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /C shutdown -m \\192.168.10." & Equipo & " -r", AppWinStyle.MinimizedFocus, False, -1)
-        Threading.Thread.Sleep(3000)
-        Imagen(Equipo).Image = PBECReiniciando.Image
-        Threading.Thread.Sleep(3000)
-        Verificar_Estado_de_Red(Equipo)
+        Estaciones.Reiniciar(sender)
     End Sub
 
     Private Sub Menu_Instalar_Click(sender As Object, e As EventArgs) Handles Menu_Instalar_EC05.Click, Menu_Instalar_EC06.Click, Menu_Instalar_EC07.Click, _
@@ -591,11 +516,7 @@ Partial Public Class LC_V31
             Menu_Instalar_EC32.Click, Menu_Instalar_EC33.Click, Menu_Instalar_EC34.Click, _
             Menu_Instalar_EC35.Click, Menu_Instalar_EC36.Click, Menu_Instalar_EC37.Click, _
             Menu_Instalar_EC38.Click, Menu_Instalar_EC39.Click
-        Dim Equipo As Integer = Strings.Right(sender.Name, 2)
-        If MsgBox("Deseas Realizar la Copia de los Archivos?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /C xcopy \\203.0.113.10\Instaladores \\192.168.10." & Equipo & "\Instaladores\ /s /e /c /k /y /d", AppWinStyle.MinimizedFocus, False, -1)
-        If MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Exit Sub
-        Shell("cmd.exe /C PsExec.exe \\192.168.10." & Equipo & " C:\Instaladores\Instalar.bat", AppWinStyle.MinimizedFocus, False, -1)
+        Estaciones.Instalar(sender)
     End Sub
 
 End Class
