@@ -40,6 +40,7 @@ Public Class Laboratorio
     ''' <summary>Signs in the matricula typed in the station's text box (on Enter).</summary>
     Sub Registrar(ByVal Caja As ToolStripTextBox, ByVal Conexion As MySqlConnection)
         Dim Nombre As Control = Pantalla.Controls("Nombre")
+        Dim Numero = Equipo(Caja)
         Dim Coincidencias As Byte
         Dim Datos As New DataSet
         Try
@@ -55,11 +56,11 @@ Public Class Laboratorio
                 Registra.Parameters.AddWithValue("@matricula", Caja.Text)
                 Registra.Parameters.AddWithValue("@hora_entrada", DateTime.Now)
                 Registra.Parameters.AddWithValue("@hora_salida", DateTime.Now)
-                Registra.Parameters.AddWithValue("@id_pc", Equipo(Caja))
+                Registra.Parameters.AddWithValue("@id_pc", Numero)
                 Nombre.Text = Datos.Tables("alumnos").Rows(0).Item("nombres")
                 Registra.ExecuteNonQuery()
                 Dim Cambia_Estado As New MySqlCommand("UPDATE pcs_" & Sufijo & " SET id_estado_pc=2 WHERE id_pc_" & Sufijo & "=@id_pc", Conexion)
-                Cambia_Estado.Parameters.AddWithValue("@id_pc", Equipo(Caja))
+                Cambia_Estado.Parameters.AddWithValue("@id_pc", Numero)
                 Cambia_Estado.ExecuteNonQuery()
                 MsgBox("Matricula Registrada  " + Nombre.Text, vbInformation, "Aviso")
             Else
