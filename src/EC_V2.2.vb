@@ -151,7 +151,7 @@ Partial Public Class EC_V2
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMEC09.Click
         Dim Comando As String
         Dim Mensaje As String
-        Comando = "wolcmd A4:1F:72:87:BF:08 192.168.11.11 255.255.255.0 1"
+        Comando = "wolcmd A4:1F:72:87:BF:08 192.168.11.9 255.255.255.0 1"
         Mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
         If (Mensaje = vbYes) Then
             Shell("cmd.exe /C" & Comando, vbMinimizedFocus)

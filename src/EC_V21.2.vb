@@ -2,7 +2,7 @@ Partial Public Class EC_V21
     Inherits System.Windows.Forms.Form
 
     Private Sub ToolStripMenuItem69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem69.Click
-        Dim wol As String = "wolcmd A4:1F:72:88:C8:FC 192.168.11.11 255.255.255.0 1"
+        Dim wol As String = "wolcmd F0:92:1C:EC:7F:6F 192.168.11.19 255.255.255.0 1"
         Dim da As String = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
         ' MsgBoxResult.Yes is 6. The result is stored as a string and converted back for this
         ' comparison, so any other answer just returns.

@@ -48,11 +48,7 @@ Partial Public Class EC_V21
     Private Property respuesta As MsgBoxResult
 
 #Region "V2"
-    ''' <summary>
-    ''' Clicking the PBEC09 icon also runs this handler, so a plain click on that icon asks to wake
-    ''' a machine.
-    ''' </summary>
-    Private Sub EncenderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncenderToolStripMenuItem.Click, PBEC09.Click
+    Private Sub EncenderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncenderToolStripMenuItem.Click
         Dim Encender As String
         Dim mensaje As String
 
@@ -143,10 +139,14 @@ Partial Public Class EC_V21
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMEC09.Click
+    ''' <summary>
+    ''' Clicking the PBEC09 icon also runs this handler, so a plain click on that icon asks to wake
+    ''' it.
+    ''' </summary>
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMEC09.Click, PBEC09.Click
         Dim Encender As String
         Dim mensaje As String
-        Encender = "wolcmd A4:1F:72:87:BF:08 192.168.11.11 255.255.255.0 1"
+        Encender = "wolcmd A4:1F:72:87:BF:08 192.168.11.9 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
         If mensaje = 6 Then
             Shell("cmd.exe /C" +
@@ -265,7 +265,7 @@ Partial Public Class EC_V21
     Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
         Dim Encender As String
         Dim mensaje As String
-        Encender = "wolcmd A4:1F:72:88:C8:FC 192.168.11.11 255.255.255.0 1"
+        Encender = "wolcmd B0:22:7A:2C:F0:80 192.168.11.1 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
         If mensaje = 6 Then
             Shell("cmd.exe /C" +
@@ -293,7 +293,7 @@ Partial Public Class EC_V21
     Private Sub ToolStripMenuItem61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem61.Click
         Dim Encender As String
         Dim mensaje As String
-        Encender = "wolcmd A4:1F:72:88:C8:FC 192.168.11.11 255.255.255.0 1"
+        Encender = "wolcmd f0-92-1c-ef-9d-ef 192.168.11.17 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
         If mensaje = 6 Then
             Shell("cmd.exe /C" +
@@ -307,7 +307,7 @@ Partial Public Class EC_V21
     Private Sub ToolStripMenuItem65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem65.Click
         Dim Encender As String
         Dim mensaje As String
-        Encender = "wolcmd A4:1F:72:88:C8:FC 192.168.11.11 255.255.255.0 1"
+        Encender = "wolcmd f0:92:1c:f0:cb:04 192.168.11.18 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
         If mensaje = 6 Then
             Shell("cmd.exe /C" +
@@ -321,7 +321,7 @@ Partial Public Class EC_V21
     Private Sub ToolStripMenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem25.Click
         Dim Encender As String
         Dim mensaje As String
-        Encender = "wolcmd A4:1F:72:88:C8:FC 192.168.11.11 255.255.255.0 1"
+        Encender = "wolcmd B0:22:7A:2C:EF:E3 192.168.11.2 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
         If mensaje = 6 Then
             Shell("cmd.exe /C" +
@@ -335,7 +335,7 @@ Partial Public Class EC_V21
     Private Sub ToolStripMenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem49.Click
         Dim Encender As String
         Dim mensaje As String
-        Encender = "wolcmd A4:1F:72:88:C8:FC 192.168.11.11 255.255.255.0 1"
+        Encender = "wolcmd B0:22:7A:2D:87:F6 192.168.11.3 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
         If mensaje = 6 Then
             Shell("cmd.exe /C" +

@@ -269,7 +269,7 @@ Partial Public Class EC_V22
             On Error Resume Next
 
             Estado = My.Computer.Network.Ping(IP)
-            If Estado Then
+            If Not Estado Then
 
                 PBEC11.Image = PBECApagada.Image
 
@@ -278,7 +278,6 @@ Partial Public Class EC_V22
 
             End If
         End If
-        PBEC11.Image = PBECBloqueada.Image
 
     End Sub
 
@@ -391,7 +390,7 @@ Partial Public Class EC_V22
 
     End Sub
 
-    Private Sub Reinicar_TSMI_EC11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reinicar_EC11.Click
+    Private Async Sub Reinicar_TSMI_EC11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reinicar_EC11.Click
 
         Dim reinicar As String = "shutdown -m \\ec11 -r"
 
@@ -402,15 +401,15 @@ Partial Public Class EC_V22
             ' Asks ec11 to restart, through the Windows shutdown command.
             Shell("cmd.exe /C " & reinicar, AppWinStyle.MinimizedFocus)
             ' The box turns to PBECReiniciando only after 30 s. A further 60 s pass before the
-            ' ping check, so about 90 s in all.
-            Thread.Sleep(30000)
+            ' ping check, so about 90 s in all, while the form goes on taking input.
+            Await Tasks.Task.Delay(30000)
             PBEC11.Image = PBECReiniciando.Image
 
         Else
             Exit Sub
         End If
 
-        Thread.Sleep(60000)
+        Await Tasks.Task.Delay(60000)
         Verificar_Estado_de_Red__EC11()
     End Sub
 

@@ -198,9 +198,8 @@ Partial Public Class EC_V31
         Sql2 = "C:\Windows\System32\PsExec.exe \\192.168.11.1 C:\Instaladores\Instalar.bat"
         Dim Copiar As String = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
         If Copiar = MsgBoxResult.Yes Then
-            ' This copy also runs without waiting. The install prompt can be answered, and
-            ' Instalar.bat started, while xcopy is still copying.
-            Shell("cmd.exe /C " + Sql1, AppWinStyle.MinimizedFocus, False, -1)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " + Sql1, AppWinStyle.MinimizedFocus, True, -1)
             Dim Instalar As String = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If Instalar = MsgBoxResult.Yes Then
                 Shell("cmd.exe /C " + Sql2, AppWinStyle.MinimizedFocus, False, -1)
@@ -351,7 +350,7 @@ Partial Public Class EC_V31
         Sql2 = "C:\Windows\System32\PsExec.exe \\192.168.11.2 C:\Instaladores\Instalar.bat"
         Dim Copiar As String = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
         If Copiar = MsgBoxResult.Yes Then
-            Shell("cmd.exe /C " + Sql1, AppWinStyle.MinimizedFocus, False, -1)
+            Shell("cmd.exe /C " + Sql1, AppWinStyle.MinimizedFocus, True, -1)
             Dim Instalar As String = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If Instalar = MsgBoxResult.Yes Then
                 Shell("cmd.exe /C " + Sql2, AppWinStyle.MinimizedFocus, False, -1)
@@ -502,7 +501,7 @@ Partial Public Class EC_V31
         Sql2 = "C:\Windows\System32\PsExec.exe \\192.168.11.3 C:\Instaladores\Instalar.bat"
         Dim Copiar As String = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
         If Copiar = MsgBoxResult.Yes Then
-            Shell("cmd.exe /C " + Sql1, AppWinStyle.MinimizedFocus, False, -1)
+            Shell("cmd.exe /C " + Sql1, AppWinStyle.MinimizedFocus, True, -1)
             Dim Instalar As String = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If Instalar = MsgBoxResult.Yes Then
                 Shell("cmd.exe /C " + Sql2, AppWinStyle.MinimizedFocus, False, -1)

@@ -59,9 +59,8 @@ Partial Public Class EC_V31
         Dim Copiar, Instalar As String
         Copiar = MsgBox("Deseas Realizar la Copia los Archivos?", vbYesNo, "Si")
         If Copiar = 6 Then
-            Shell("cmd.exe /C " & Copiar_instalacion, 2)
-            ' The copy is not awaited, so this prompt can appear while xcopy is still running.
-            ' Answering Yes then may start Instalar.bat before all its files arrive.
+            Shell("cmd.exe /C " & Copiar_instalacion, 2, True)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
             Instalar = MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si")
             If Instalar = 6 Then
                 Shell("cmd.exe /C " & Comando_Instalacion, 2)
@@ -240,9 +239,8 @@ Partial Public Class EC_V31
         Dim Copiar, Instalar As String
         Copiar = MsgBox("Deseas Realizar la Copia los Archivos?", vbYesNo, "Si")
         If Copiar = 6 Then
-            ' Same copy-then-install sequence as EC20. The install prompt does not wait for the
-            ' copy to finish.
-            Shell("cmd.exe /C " & Copiar_instalacion, 2)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " & Copiar_instalacion, 2, True)
             Instalar = MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si")
             If Instalar = 6 Then
                 Shell("cmd.exe /C " & Comando_Instalacion, 2)
@@ -406,8 +404,8 @@ Partial Public Class EC_V31
         Dim Copiar, Instalar As String
         Copiar = MsgBox("Deseas Realizar la Copia los Archivos?", vbYesNo, "Si")
         If Copiar = 6 Then
-            ' The copy is not awaited before the install prompt appears.
-            Shell("cmd.exe /C " & Copiar_instalacion, 2)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " & Copiar_instalacion, 2, True)
             Instalar = MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si")
             If Instalar = 6 Then
                 Shell("cmd.exe /C " & Comando_Instalacion, 2)

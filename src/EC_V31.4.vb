@@ -23,11 +23,10 @@ Partial Public Class EC_V31
         x = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
         If x = vbYes Then
             ''------------------------------Realiza la Copia los Archivos-------------------------------------
-            Shell("cmd.exe /C " & h, AppWinStyle.MinimizedFocus)
+            Shell("cmd.exe /C " & h, AppWinStyle.MinimizedFocus, True)
             ''------------------------------------------------------------------------------------------------
             Dim z As String
-            ' Shell returns without waiting, so the copy may still be running when this prompt is
-            ' answered.
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
             z = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If z = vbYes Then
                 ''---------------------------Realiza la Instalacion de la Aplicaciones-----------------------------
@@ -252,7 +251,7 @@ Partial Public Class EC_V31
         x = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
         If x = vbYes Then
             ''------------------------------Realiza la Copia los Archivos-------------------------------------
-            Shell("cmd.exe /C " & h, AppWinStyle.MinimizedFocus)
+            Shell("cmd.exe /C " & h, AppWinStyle.MinimizedFocus, True)
             ''------------------------------------------------------------------------------------------------
             Dim z As String
             z = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")

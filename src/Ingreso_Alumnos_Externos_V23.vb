@@ -5,8 +5,8 @@ Public Class Ingreso_Alumnos_Externos_V23
     Private comandos As New MySqlCommand
 
     ''' <summary>
-    ''' Opened once when the form loads and left open. If the open fails, every later insert raises
-    ''' an error that the click handler shows.
+    ''' Opened once when the form loads and kept open until the form closes. If the open fails,
+    ''' every later insert raises an error that the click handler shows.
     ''' </summary>
     Private Sub Ingresar_Alumnos_Externos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -15,6 +15,10 @@ Public Class Ingreso_Alumnos_Externos_V23
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Private Sub Ingresar_Alumnos_Externos_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        conexion.Close()
     End Sub
 
     ''' <summary>

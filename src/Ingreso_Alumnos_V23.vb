@@ -5,7 +5,8 @@ Public Class Ingreso_Alumnos_V23
     Private comandos As New MySqlCommand
 
     ''' <summary>
-    ''' Opened once when the form loads. If it fails, each insert reports its own error.
+    ''' Opened once when the form loads and closed with the form. If it fails, each insert reports
+    ''' its own error.
     ''' </summary>
     Private Sub Ingreso_Alumnos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -14,6 +15,10 @@ Public Class Ingreso_Alumnos_V23
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Private Sub Ingreso_Alumnos_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        conexion.Close()
     End Sub
 
     ''' <summary>

@@ -171,7 +171,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC01.Image = PBECBloqueada.Image
         End If
-        PBEC01.Image = PBECBloqueada.Image
     End Sub
 
     Private Sub Menu_Apagar_EC01_Click(sender As Object, e As EventArgs) Handles Menu_Apagar_EC01.Click
@@ -251,9 +250,8 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim opc1 As String
         opc = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
         If opc = MsgBoxResult.Yes Then
-            ' Shell does not wait for xcopy, so the copy may still be running when the next
-            ' question is answered.
-            Shell("cmd.exe /C " & copy, AppWinStyle.MinimizedFocus)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " & copy, AppWinStyle.MinimizedFocus, True)
             opc1 = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If opc1 = MsgBoxResult.Yes Then
                 Shell("cmd.exe /C " & PsEXEC, AppWinStyle.MinimizedFocus)
@@ -356,7 +354,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC02.Image = PBECBloqueada.Image
         End If
-        PBEC02.Image = PBECBloqueada.Image
     End Sub
 
     Private Sub Menu_Apagar_EC02_Click(sender As Object, e As EventArgs) Handles Menu_Apagar_EC02.Click
@@ -422,7 +419,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim opc1 As String
         opc = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
         If opc = MsgBoxResult.Yes Then
-            Shell("cmd.exe /C " & copy, AppWinStyle.MinimizedFocus)
+            Shell("cmd.exe /C " & copy, AppWinStyle.MinimizedFocus, True)
             opc1 = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If opc1 = MsgBoxResult.Yes Then
                 Shell("cmd.exe /C " & PsEXEC, AppWinStyle.MinimizedFocus)
@@ -468,7 +465,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC03.Image = PBECBloqueada.Image
         End If
-        PBEC03.Image = PBECBloqueada.Image
     End Sub
 
     Private Sub Matricula_EC03_KeyDown(sender As Object, e As KeyEventArgs) Handles Matricula_EC03.KeyDown

@@ -55,10 +55,8 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim Forma_2 As String
         Forma_1 = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
         If Forma_1 = vbYes Then
-            Shell("cmd.exe /C " & Comando_1, AppWinStyle.MinimizedFocus)
-            ' Shell does not wait for xcopy, so this question is the only pause between copying
-            ' and installing. Answering before the copy ends runs Instalar.bat on an incomplete
-            ' folder.
+            Shell("cmd.exe /C " & Comando_1, AppWinStyle.MinimizedFocus, True)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
             Forma_2 = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If Forma_2 = vbYes Then
                 Shell("cmd.exe /C " & Comando_2, AppWinStyle.MinimizedFocus)
@@ -183,8 +181,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC04.Image = PBECBloqueada.Image
         End If
-        ' Whatever the ping returned, the icon on return is PBECBloqueada.
-        PBEC04.Image = PBECBloqueada.Image
     End Sub
     Private Sub Menu_Apagar_EC04_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Apagar_EC04.Click
         ' This targets the machine by the host name ec04, while the ping below uses its IP. Both
@@ -249,7 +245,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim Forma_2 As String
         Forma_1 = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
         If Forma_1 = vbYes Then
-            Shell("cmd.exe /C " & Comando_1, AppWinStyle.MinimizedFocus)
+            Shell("cmd.exe /C " & Comando_1, AppWinStyle.MinimizedFocus, True)
             Forma_2 = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If Forma_2 = vbYes Then
                 Shell("cmd.exe /C " & Comando_2, AppWinStyle.MinimizedFocus)
@@ -345,7 +341,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC05.Image = PBECBloqueada.Image
         End If
-        PBEC05.Image = PBECBloqueada.Image
     End Sub
     Private Sub Menu_Apagar_EC05_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Apagar_EC05.Click
         Dim Comando = "shutdown -m \\ec05 -s"
@@ -402,7 +397,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Dim Forma_2 As String
         Forma_1 = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
         If Forma_1 = vbYes Then
-            Shell("cmd.exe /C " & Comando_1, AppWinStyle.MinimizedFocus)
+            Shell("cmd.exe /C " & Comando_1, AppWinStyle.MinimizedFocus, True)
             Forma_2 = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If Forma_2 = vbYes Then
                 Shell("cmd.exe /C " & Comando_2, AppWinStyle.MinimizedFocus)
@@ -498,7 +493,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC06.Image = PBECBloqueada.Image
         End If
-        PBEC06.Image = PBECBloqueada.Image
     End Sub
     Private Sub Menu_Apagar_EC06_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Apagar_EC06.Click
         Dim Comando = "shutdown -m \\ec06 -s"

@@ -64,9 +64,8 @@ Partial Public Class Ingreso_Alumnos_V3
 
         Respuesta = (MsgBox("Deseas Realizar la Copia los Archivos?", vbYesNo, "Si"))
         If Respuesta = vbYes Then
-            ' Shell does not wait for xcopy. Answer the next prompt only after the copy window
-            ' closes, or Instalar.bat may start on a partial copy.
-            Shell("cmd.exe /C " & Comando1, vbMinimizedFocus)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " & Comando1, vbMinimizedFocus, True)
             Respuesta = (MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si"))
             If Respuesta = vbYes Then
 
@@ -189,7 +188,7 @@ Partial Public Class Ingreso_Alumnos_V3
     End Sub
 
     ''' <summary>
-    ''' Same check as Verificar_Encendido_EC09. The picture ends on PBECBloqueada.
+    ''' Same check as Verificar_Encendido_EC09, but the picture keeps what the ping chose.
     ''' </summary>
     Public Sub Verificar_Estado_de_Red_EC09(ByVal IP As String)
 
@@ -210,7 +209,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC09.Image = PBECBloqueada.Image
         End If
-        PBEC09.Image = PBECBloqueada.Image
     End Sub
 
     Private Sub Menu_Apagar_EC09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Apagar_EC09.Click
@@ -294,7 +292,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
         Respuesta = (MsgBox("Deseas Realizar la Copia los Archivos?", vbYesNo, "Si"))
         If Respuesta = vbYes Then
-            Shell("cmd.exe /C " & Comando1, vbMinimizedFocus)
+            Shell("cmd.exe /C " & Comando1, vbMinimizedFocus, True)
             Respuesta = (MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si"))
             If Respuesta = vbYes Then
 
@@ -405,7 +403,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC10.Image = PBECBloqueada.Image
         End If
-        PBEC10.Image = PBECBloqueada.Image
     End Sub
 
     Private Sub Menu_Apagar_EC10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Apagar_EC10.Click
@@ -483,7 +480,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
         Respuesta = (MsgBox("Deseas Realizar la Copia los Archivos?", vbYesNo, "Si"))
         If Respuesta = vbYes Then
-            Shell("cmd.exe /C " & Comando1, vbMinimizedFocus)
+            Shell("cmd.exe /C " & Comando1, vbMinimizedFocus, True)
             Respuesta = (MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si"))
             If Respuesta = vbYes Then
 
@@ -579,7 +576,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC11.Image = PBECBloqueada.Image
         End If
-        PBEC11.Image = PBECBloqueada.Image
     End Sub
 
     Public Sub Verificar_Encendido_EC11(ByVal IP_EC11 As String)

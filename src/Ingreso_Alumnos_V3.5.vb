@@ -52,9 +52,8 @@ Partial Public Class Ingreso_Alumnos_V3
         respuesta = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
 
         If respuesta = vbYes Then
-            ' Shell does not wait for xcopy. The install prompt can appear while the copy is still
-            ' running, so only the operator's answer separates the two steps.
-            Shell("cmd.exe /C " & Copia_de_Archivos_EC11, AppWinStyle.MinimizedFocus)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " & Copia_de_Archivos_EC11, AppWinStyle.MinimizedFocus, True)
 
             respuesta = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
 
@@ -191,7 +190,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC12.Image = PBECBloqueada.Image
         End If
-        PBEC12.Image = PBECBloqueada.Image
     End Sub
 
     Private Sub Menu_Apagar_EC12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Apagar_EC12.Click
@@ -273,7 +271,7 @@ Partial Public Class Ingreso_Alumnos_V3
         respuesta = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
 
         If respuesta = vbYes Then
-            Shell("cmd.exe /C " & Copia_de_Archivos_EC12, AppWinStyle.MinimizedFocus)
+            Shell("cmd.exe /C " & Copia_de_Archivos_EC12, AppWinStyle.MinimizedFocus, True)
             respuesta = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
 
             If respuesta = vbYes Then
@@ -389,7 +387,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC17.Image = PBECBloqueada.Image
         End If
-        PBEC17.Image = PBECBloqueada.Image
     End Sub
 
     Private Sub Menu_Apagar_EC17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Apagar_EC17.Click
@@ -467,7 +464,7 @@ Partial Public Class Ingreso_Alumnos_V3
         respuesta = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
 
         If respuesta = vbYes Then
-            Shell("cmd.exe /C " & Copia_de_Archivos_EC17, AppWinStyle.MinimizedFocus)
+            Shell("cmd.exe /C " & Copia_de_Archivos_EC17, AppWinStyle.MinimizedFocus, True)
             respuesta = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
 
             If respuesta = vbYes Then
@@ -581,7 +578,6 @@ Partial Public Class Ingreso_Alumnos_V3
         Else
             PBEC18.Image = PBECBloqueada.Image
         End If
-        PBEC18.Image = PBECBloqueada.Image
     End Sub
 
     Private Sub Menu_Apagar_EC18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Apagar_EC18.Click

@@ -20,9 +20,8 @@ Partial Public Class Ingreso_Alumnos_V3
         Respuesta1 = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
 
         If Respuesta1 = DialogResult.Yes Then
-            ' Shell returns without waiting, so the install question can appear while xcopy is
-            ' still copying.
-            Shell("cmd.exe /C " & Instalar)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " & Instalar, AppWinStyle.MinimizedFocus, True)
             Respuesta2 = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If Respuesta2 = DialogResult.Yes Then
                 Shell("cmd.exe /C " & Instalar1)
@@ -152,7 +151,6 @@ Partial Public Class Ingreso_Alumnos_V3
         End If
 
 
-        PBEC19.Image = PBECBloqueada.Image
 
     End Sub
     Private Sub Menu_Apagar_EC19_Click(sender As Object, e As EventArgs) Handles Menu_Apagar_EC19.Click
@@ -243,7 +241,7 @@ Partial Public Class Ingreso_Alumnos_V3
         Respuesta1 = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
 
         If Respuesta1 = DialogResult.Yes Then
-            Shell("cmd.exe /C " & Instalar)
+            Shell("cmd.exe /C " & Instalar, AppWinStyle.MinimizedFocus, True)
             Respuesta2 = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If Respuesta2 = DialogResult.Yes Then
                 Shell("cmd.exe /C " & Instalar1)

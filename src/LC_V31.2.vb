@@ -24,9 +24,8 @@ Partial Public Class LC_V31
         Mensaje = MsgBox("Deseas Realizar la Copia de los Archivos?", vbYesNo, "Si")
         Dim Respuesta As String
         If (Mensaje = vbYes) Then
-            ' Shell returns without waiting, so the install prompt can appear and be accepted
-            ' while the copy is still running.
-            Shell("cmd.exe /C " + Copiar_Instaladores_a_EC01)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " + Copiar_Instaladores_a_EC01, AppWinStyle.MinimizedFocus, True)
             Respuesta = MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si")
             If (Respuesta = vbYes) Then
                 Shell("cmd.exe /C " + Instalar_en_EC01)
@@ -212,9 +211,8 @@ Partial Public Class LC_V31
         Mensaje = MsgBox("Deseas Realizar la Copia de los Archivos?", vbYesNo, "Si")
         Dim Respuesta As String
         If (Mensaje = vbYes) Then
-            ' Shell returns without waiting, so the install can start before the copy has
-            ' finished.
-            Shell("cmd.exe /C " + Copiar_Instaladores_a_EC02)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " + Copiar_Instaladores_a_EC02, AppWinStyle.MinimizedFocus, True)
             Respuesta = MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si")
             If (Respuesta = vbYes) Then
                 Shell("cmd.exe /C " + Instalar_en_EC02)
@@ -377,9 +375,8 @@ Partial Public Class LC_V31
         Mensaje = MsgBox("Deseas Realizar la Copia de los Archivos?", vbYesNo, "Si")
         Dim Respuesta As String
         If (Mensaje = vbYes) Then
-            ' Shell returns before xcopy finishes, so the install prompt does not wait for the
-            ' copy.
-            Shell("cmd.exe /C " + Copiar_Instaladores_a_EC03)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " + Copiar_Instaladores_a_EC03, AppWinStyle.MinimizedFocus, True)
             Respuesta = MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si")
             If (Respuesta = vbYes) Then
                 Shell("cmd.exe /C " + Instalar_en_EC03)
@@ -543,8 +540,8 @@ Partial Public Class LC_V31
         Mensaje = MsgBox("Deseas Realizar la Copia de los Archivos?", vbYesNo, "Si")
         Dim Respuesta As String
         If (Mensaje = vbYes) Then
-            ' Shell returns immediately, so the install can be confirmed before the copy ends.
-            Shell("cmd.exe /C " + Copiar_Instaladores_a_EC04)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " + Copiar_Instaladores_a_EC04, AppWinStyle.MinimizedFocus, True)
             Respuesta = MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si")
             If (Respuesta = vbYes) Then
                 Shell("cmd.exe /C " + Instalar_en_EC04)

@@ -9,9 +9,8 @@ Partial Public Class LC_V31
         Dim Inst As String
         cop = MsgBox("Deseas Realizar la Copia de los Archivos?", MsgBoxStyle.YesNo, "Si")
         If cop = vbYes Then
-            ' Shell returns without waiting, so the next prompt can appear while xcopy is still
-            ' copying.
-            Shell("cmd.exe /C " & Desde, AppWinStyle.MinimizedFocus)
+            ' Shell waits for xcopy to end, so the install prompt comes after the copy.
+            Shell("cmd.exe /C " & Desde, AppWinStyle.MinimizedFocus, True)
             Inst = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
             If Inst = vbYes Then
                 Shell("cmd.exe /C " & Instalador, AppWinStyle.MinimizedFocus)

@@ -72,10 +72,10 @@ Public Class Laboratorio
         Caja.Text = ""
     End Sub
 
-    ''' <summary>After a Yes, hands the command line to cmd.exe; False after a No.</summary>
-    Private Function Ordenar(ByVal Pregunta As String, ByVal Comando As String) As Boolean
+    ''' <summary>After a Yes, hands the command line to cmd.exe (waiting for it to end if Esperar); False after a No.</summary>
+    Private Function Ordenar(ByVal Pregunta As String, ByVal Comando As String, Optional ByVal Esperar As Boolean = False) As Boolean
         If MsgBox(Pregunta, MsgBoxStyle.YesNo, "Si") <> MsgBoxResult.Yes Then Return False
-        Shell("cmd.exe " & Comando, AppWinStyle.MinimizedFocus, False, -1)
+        Shell("cmd.exe " & Comando, AppWinStyle.MinimizedFocus, Esperar, -1)
         Return True
     End Function
 
@@ -118,7 +118,7 @@ Public Class Laboratorio
 
     Sub Instalar(ByVal sender As Object)
         Dim Numero = Equipo(sender)
-        If Ordenar(Pregunta_Copia, "/C xcopy " & Copiar_Desde & " \\" & Direccion & Numero & "\Instaladores\ /s /e /c /k /y /d") Then
+        If Ordenar(Pregunta_Copia, "/C xcopy " & Copiar_Desde & " \\" & Direccion & Numero & "\Instaladores\ /s /e /c /k /y /d", True) Then
             Ordenar("Deseas Realizar la Instalacion?", "/C " & PsExec & " \\" & Direccion & Numero & " C:\Instaladores\Instalar.bat")
         End If
     End Sub

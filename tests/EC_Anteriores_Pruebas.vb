@@ -37,6 +37,28 @@ Public Class EC_Anteriores_Pruebas
         Next
     End Sub
 
+    <Fact>
+    Sub EC_V22_muestra_apagado_el_EC11_que_no_responde()
+        Pantallas.EC_V22.Verificar_Estado_de_Red_EC11(Nothing)
+        Assert.Same(Pantallas.EC_V22.PBECApagada.Image, Pantallas.EC_V22.PBEC11.Image)
+    End Sub
+
+    <Fact>
+    Sub Reiniciar_EC11_en_EC_V22_deja_la_pantalla_atender()
+        Pantallas.EC_V22.Show()
+        Dim Reloj = Diagnostics.Stopwatch.StartNew()
+        Assert.Equal({"/C shutdown -m \\ec11 -r"}, Pulsar(Pantallas.EC_V22.Reinicar_EC11, "Yes"))
+        Assert.True(Reloj.Elapsed.TotalSeconds < 20)
+    End Sub
+
+    <Fact>
+    Sub Pulsar_el_icono_de_EC09_en_EC_V21_lo_despierta()
+        Pantallas.EC_V21.Show()
+        Limpiar_Bitacora()
+        Responder(Sub() Provocar(Pantallas.EC_V21.PBEC09, "OnClick", EventArgs.Empty), "Yes")
+        Assert.Equal({"/Cwolcmd A4:1F:72:87:BF:08 192.168.11.9 255.255.255.0 1"}, Lineas(1))
+    End Sub
+
     <Theory>
     <InlineData("EC_V22", "Encender_EC11", "/Cwolcmd A4:1F:72:88:C8:FC 192.168.11.11 255.255.255.0 1", "PBEC11", "PBECBloqueada")>
     <InlineData("EC_V22", "Apagar_EC09", "/Cshutdown -m \\ec09 -s", "PBEC09", "PBECApagada")>
@@ -52,7 +74,7 @@ Public Class EC_Anteriores_Pruebas
     <InlineData("EC_V21", "ApagarToolStripMenuItem", "/Cshutdown -m \\ec11 -s", "PBEC11", "PBECApagada")>
     <InlineData("EC_V21", "ToolStripMenuItem7", "/c psexec -accepteula -i 1 -s \\ec09 C:\bloqueo.bat", Nothing, Nothing)>
     <InlineData("EC_V21", "ToolStripMenuItem8", "/C shutdown -m \\ec09 -r", "PBEC09", "PBECApagada")>
-    <InlineData("EC_V21", "ToolStripMenuItem13", "/Cwolcmd A4:1F:72:88:C8:FC 192.168.11.11 255.255.255.0 1", "PBEC01", "PBECIniciando")>
+    <InlineData("EC_V21", "ToolStripMenuItem13", "/Cwolcmd B0:22:7A:2C:F0:80 192.168.11.1 255.255.255.0 1", "PBEC01", "PBECIniciando")>
     Sub Cada_orden_llega_al_equipo_tras_un_Si(pantalla As String, elemento As String, orden As String, imagen As String, estado As String)
         Dim Forma As Form = Campo(Pantallas, pantalla)
         Forma.Show()

@@ -18,6 +18,15 @@ Public Class Ingreso_Alumnos_V3_Pruebas
         Next
     End Sub
 
+    ''' <summary>A ping that fails (here on no address at all) stands for a station that is off.</summary>
+    <Fact>
+    Sub La_revision_de_red_muestra_apagado_el_equipo_que_no_responde()
+        For Each Equipo In {1, 2, 3, 4, 5, 6, 9, 10, 11, 12, 17, 18, 19}
+            CallByName(Pantalla, "Verificar_Estado_de_Red_EC" & Format(Equipo, "00"), CallType.Method, New Object() {Nothing})
+            Assert.Same(Pantalla.PBECApagada.Image, CType(Pantalla.Controls("PBEC" & Format(Equipo, "00")), PictureBox).Image)
+        Next
+    End Sub
+
     <Fact>
     Sub Registrar_una_matricula_marca_el_equipo()
         For Each Imagen In {Pantalla.PBEC03, Pantalla.PBEC05}

@@ -8,10 +8,11 @@ Public MustInherit Class Laboratorio_Pruebas
     Private ReadOnly Pantalla As Form
     Private ReadOnly Red, Laboratorio, Instaladores, PsExec As String
     Private ReadOnly Original, Nueva As Integer
+    Private ReadOnly Propios As Integer()
 
-    Protected Sub New(pantalla As Form, red As String, laboratorio As String, instaladores As String, psexec As String, original As Integer, nueva As Integer)
+    Protected Sub New(pantalla As Form, red As String, laboratorio As String, instaladores As String, psexec As String, original As Integer, nueva As Integer, ParamArray propios() As Integer)
         Me.Pantalla = pantalla : Me.Red = red : Me.Laboratorio = laboratorio : Me.Instaladores = instaladores : Me.PsExec = psexec
-        Me.Original = original : Me.Nueva = nueva
+        Me.Original = original : Me.Nueva = nueva : Me.Propios = propios
         Assert.Empty(Responder(AddressOf pantalla.Show))
     End Sub
 
@@ -43,6 +44,15 @@ Public MustInherit Class Laboratorio_Pruebas
             Assert.Equal(CStr(Equipo), Consultar("SELECT GROUP_CONCAT(id_pc_" & Laboratorio & ") FROM ca.pcs_" & Laboratorio & " WHERE id_estado_pc=2"))
             Assert.Equal("Ana", Pantalla.Controls("Nombre").Text)
             Assert.Equal("", Elemento(Imagen(Equipo), Nothing).Text)
+        Next
+    End Sub
+
+    ''' <summary>The other stations with code or a menu of their own.</summary>
+    <Fact>
+    Sub Registrar_en_cada_equipo_propio_marca_ese_equipo()
+        For Each Equipo In Propios
+            Registrar(Imagen(Equipo), Nuevo_Alumno("Ana"))
+            Assert.Equal(CStr(Equipo), Consultar("SELECT GROUP_CONCAT(id_pc_" & Laboratorio & ") FROM ca.pcs_" & Laboratorio & " WHERE id_estado_pc=2"))
         Next
     End Sub
 
@@ -106,16 +116,7 @@ Public Class EC_V31_Pruebas
     Inherits Laboratorio_Pruebas
 
     Sub New()
-        MyBase.New(Pantallas.EC_V31, "192.168.11.", "ec", "203.0.113.42", "C:\Windows\System32\PsExec.exe", 1, 9)
-    End Sub
-
-    ''' <summary>EC03's and EC21's own code, and EC07's own menu.</summary>
-    <Fact>
-    Sub Registrar_en_EC03_EC07_y_EC21_marca_ese_equipo()
-        For Each Equipo In {3, 7, 21}
-            Registrar(Imagen(Equipo), Nuevo_Alumno("Ana"))
-            Assert.Equal(CStr(Equipo), Consultar("SELECT GROUP_CONCAT(id_pc_ec) FROM ca.pcs_ec WHERE id_estado_pc=2"))
-        Next
+        MyBase.New(Pantallas.EC_V31, "192.168.11.", "ec", "203.0.113.42", "C:\Windows\System32\PsExec.exe", 1, 9, 3, 7, 13, 14, 15, 16, 21)
     End Sub
 
 End Class
@@ -124,7 +125,7 @@ Public Class LC_V31_Pruebas
     Inherits Laboratorio_Pruebas
 
     Sub New()
-        MyBase.New(Pantallas.LC_V31, "192.168.10.", "lc", "203.0.113.10", "PsExec.exe", 2, 30)
+        MyBase.New(Pantallas.LC_V31, "192.168.10.", "lc", "203.0.113.10", "PsExec.exe", 2, 30, 3, 4)
     End Sub
 
 End Class
