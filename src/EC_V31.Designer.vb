@@ -2209,7 +2209,6 @@ Partial Class EC_V31
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(516, 330)
-        Me.ContextMenuStrip = Me.CMSEC18
         Me.Controls.Add(Me.Label30)
         Me.Controls.Add(Me.Label26)
         Me.Controls.Add(Me.Label27)
