@@ -333,7 +333,7 @@ Partial Public Class EC_V22
         Verificar_Estado_de_Red_EC11(IP)
     End Sub
 
-    Private Sub Apagar_TSMI_EC11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Apagar_EC11.Click
+    Private Async Sub Apagar_TSMI_EC11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Apagar_EC11.Click
         ' Asks the station named ec11 to power off, through the Windows shutdown command.
         Dim Apagar As String = "shutdown -m \\ec11 -s"
         Dim Eleccion As String = MsgBox("Deseas Apagar el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -355,16 +355,16 @@ Partial Public Class EC_V22
         Else
             Exit Sub
         End If
-        ' Runs on the UI thread, so the panel neither repaints nor takes input for these 40 s.
+        ' The panel goes on taking input during these 40 s.
         ' After Yes, the box always ends on PBECApagada, whatever the ping returned.
-        Thread.Sleep(40000)
+        Await Tasks.Task.Delay(40000)
 
         PBEC11.Image = PBECApagada.Image
 
 
     End Sub
 
-    Private Sub Bloquear_TSMI_EC11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bloquear_EC11.Click
+    Private Async Sub Bloquear_TSMI_EC11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bloquear_EC11.Click
 
         Dim Bloquear As String = "psexec -accepteula -i 1 -s \\ec11 C:\bloqueo.bat"
 
@@ -376,8 +376,8 @@ Partial Public Class EC_V22
             ' account. -accepteula skips its licence prompt.
             Shell("cmd.exe /c psexec -accepteula -i 1 -s \\ec11 C:\bloqueo.bat ", AppWinStyle.MinimizedFocus)
 
-            ' Together with the sleep at 373, the panel is blocked for 80 s after Yes.
-            Thread.Sleep(40000)
+            ' Together with the wait below, 80 s pass after Yes, while the panel goes on taking input.
+            Await Tasks.Task.Delay(40000)
 
             PBEC11.Image = PBECBloqueada.Image
 
@@ -385,7 +385,7 @@ Partial Public Class EC_V22
 
             Exit Sub
         End If
-        Thread.Sleep(40000)
+        Await Tasks.Task.Delay(40000)
 
 
     End Sub
@@ -413,7 +413,7 @@ Partial Public Class EC_V22
         Verificar_Estado_de_Red__EC11()
     End Sub
 
-    Private Sub Encender_TSMEC09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMEC09.Click
+    Private Async Sub Encender_TSMEC09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMEC09.Click
 
         Dim MAC As String = "wolcmd A4:1F:72:87:BF:08 192.168.11.9 255.255.255.0 1"
         Dim Eleccion As String = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -425,10 +425,10 @@ Partial Public Class EC_V22
             PBEC09.Image = PBECEncendiendo.Image
 
             ' Waits up to 40 s for the station to answer after the wake packet. Counting the 60 s
-            ' wait on success and the 40 s wait at 421, Yes can block the panel for about 140 s
-            ' before the final check.
+            ' wait on success and the 40 s wait below, about 140 s pass before the final check; the
+            ' panel goes on taking input during those two waits.
             If My.Computer.Network.Ping(My.Settings.Red_EC & "9", 40000) = True Then
-                Thread.Sleep(60000)
+                Await Tasks.Task.Delay(60000)
                 MsgBox("Responde al Ping.") 'the user's computer was found
             Else
                 MsgBox("No Responde al Ping.") 'the user's computer was not found
@@ -439,7 +439,7 @@ Partial Public Class EC_V22
             Exit Sub
         End If
 
-        Thread.Sleep(40000)
+        Await Tasks.Task.Delay(40000)
 
         Verificar_Estado_de__Red_EC09()
 

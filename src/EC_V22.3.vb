@@ -5,7 +5,7 @@ Partial Public Class EC_V22
     Friend WithEvents PBEC10 As System.Windows.Forms.PictureBox
     Friend WithEvents PBEC09 As System.Windows.Forms.PictureBox
 
-    Private Sub Apagar_EC09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Apagar_EC09.Click
+    Private Async Sub Apagar_EC09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Apagar_EC09.Click
         Dim strLog, strShrCmd, resp1A As String
 
         strShrCmd = "shutdown -m \\" & "ec09 " & "-s" ' Comando para Apagar
@@ -21,7 +21,7 @@ Partial Public Class EC_V22
             ' Ping waits up to 20 seconds. A reply means the machine has not finished shutting
             ' down yet.
             If My.Computer.Network.Ping(My.Settings.Red_EC & "9", 20000) Then
-                System.Threading.Thread.Sleep(20000) ' PAUSAMOS LA EJECUCIÓN POR 20 SEG
+                Await System.Threading.Tasks.Task.Delay(20000) ' PAUSAMOS LA EJECUCIÓN POR 20 SEG
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -34,12 +34,12 @@ Partial Public Class EC_V22
 
         ' Runs after either ping result, so the off image is always shown 40 seconds later, even
         ' if the machine still answered the ping.
-        System.Threading.Thread.Sleep(40000) ' PAUSAMOS LA EJECUCIÓN POR 40 SEG
+        Await System.Threading.Tasks.Task.Delay(40000) ' PAUSAMOS LA EJECUCIÓN POR 40 SEG
         PBEC09.Image = PBECApagada.Image
 
     End Sub
 
-    Private Sub Encender_TSMEC10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Encender_EC10.Click
+    Private Async Sub Encender_TSMEC10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Encender_EC10.Click
         Dim strLog, strShrCmd, resp1C As String
 
         strShrCmd = "wolcmd A4:1F:72:88:BF:B1 192.168.11.10 255.255.255.0 1" ' Comando para Encender
@@ -52,7 +52,7 @@ Partial Public Class EC_V22
             ' A booting machine may not answer within 40 seconds, so the off image can appear even
             ' though the wake packet was sent.
             If My.Computer.Network.Ping(My.Settings.Red_EC & "10", 40000) Then
-                System.Threading.Thread.Sleep(60000) ' PAUSAMOS LA EJECUCIÓN POR 60 SEG
+                Await System.Threading.Tasks.Task.Delay(60000) ' PAUSAMOS LA EJECUCIÓN POR 60 SEG
                 MsgBox("Responde al Ping.")
 
             Else
@@ -64,7 +64,7 @@ Partial Public Class EC_V22
             Exit Sub
         End If
 
-        System.Threading.Thread.Sleep(40000) ' PAUSAMOS LA EJECUCIÓN POR 40 SEG
+        Await System.Threading.Tasks.Task.Delay(40000) ' PAUSAMOS LA EJECUCIÓN POR 40 SEG
         ' The final state comes from the network check rather than a fixed image.
         Verificar_Estado_de__Red_EC10()
     End Sub

@@ -81,7 +81,15 @@ Public Class EC_Anteriores_Pruebas
         If imagen IsNot Nothing Then Campo(Forma, imagen).Image = Nothing
         Assert.Empty(Pulsar(Campo(Forma, elemento), "No"))
         Assert.Equal({orden}, Pulsar(Campo(Forma, elemento), "Yes"))
-        If imagen IsNot Nothing Then Assert.Same(Campo(Forma, estado).Image, Campo(Forma, imagen).Image)
+        If imagen Is Nothing Then Exit Sub
+        ' The form keeps taking input while a command waits: its picture comes when the wait ends.
+        Dim Limite = Date.Now.AddSeconds(70)
+        Responder(Sub()
+                      Do Until Campo(Forma, imagen).Image Is Campo(Forma, estado).Image OrElse Date.Now > Limite
+                          Application.DoEvents() : Threading.Thread.Sleep(50)
+                      Loop
+                  End Sub)
+        Assert.Same(Campo(Forma, estado).Image, Campo(Forma, imagen).Image)
     End Sub
 
 End Class
