@@ -56,11 +56,11 @@ Partial Public Class EC_V21
         ' answer to its name. Each wake handler must carry the MAC of the machine its icon stands
         ' for.
         Encender = "wolcmd A4:1F:72:88:C8:FC 192.168.11.11 255.255.255.0 1"
-        ' MsgBox returns MsgBoxResult.Yes, whose value is 6, when the operator picks Yes. Stored
-        ' in a String it becomes "6" and is compared back as a number. "Si" is only the dialog's
+        ' MsgBox returns MsgBoxResult.Yes when the operator picks Yes. Stored in a String it
+        ' becomes "6" and is compared back as a number with vbYes. "Si" is only the dialog's
         ' title.
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             ' Shell starts cmd.exe and returns at once without waiting, so nothing here learns
             ' whether wolcmd reached the machine.
             Shell("cmd.exe /C" +
@@ -80,7 +80,7 @@ Partial Public Class EC_V21
         ' -r in the restart handlers reboots it. Both need rights on that machine.
         apagar = "shutdown -m \\ec11 -s"
         mensaje = MsgBox("Deseas Apagar el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C" +
                 apagar)
             ' The icon changes as soon as the command is launched, not when the machine actually
@@ -99,7 +99,7 @@ Partial Public Class EC_V21
         ' blocking the hidden console.
         apagar = "psexec -accepteula -i 1 -s \\ec11 C:\bloqueo.bat"
         mensaje = MsgBox("Deseas Bloquear el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             ' The command line here is written out in full, so changing the variable above has no
             ' effect on what runs.
             Shell("cmd.exe /c psexec -accepteula -i 1 -s \\ec11 C:\bloqueo.bat ")
@@ -114,7 +114,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         apagar = "shutdown -m \\ec11 -r"
         mensaje = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C " +
                 apagar)
 
@@ -128,7 +128,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         apagar = "shutdown -m \\ec09 -s"
         mensaje = MsgBox("Deseas Apagar el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C" +
                 apagar)
             ' The shutdown handlers do not agree on the image: this one shows the going-down
@@ -148,7 +148,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         Encender = "wolcmd A4:1F:72:87:BF:08 192.168.11.9 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C" +
                 Encender)
             ' The starting image stays until something else replaces it. No handler shown here
@@ -164,7 +164,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         apagar = "psexec -accepteula -i 1 -s \\ec09 C:\bloqueo.bat"
         mensaje = MsgBox("Deseas Bloquear el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /c psexec -accepteula -i 1 -s \\ec09 C:\bloqueo.bat ")
 
         Else
@@ -177,7 +177,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         apagar = "shutdown -m \\ec09 -r"
         mensaje = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C " +
                 apagar)
             ' The restart sets the off image, and no handler shown here sets it back when the
@@ -194,7 +194,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         Encender = "wolcmd A4:1F:72:88:BF:B1 192.168.11.10 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C" +
                 Encender)
             ' The icon shows the machine as on the moment the wake command is launched.
@@ -209,7 +209,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         apagar = "shutdown -m \\ec10 -s"
         mensaje = MsgBox("Deseas Apagar el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C" +
                 apagar)
             PBEC10.Image = PBECApagada.Image
@@ -223,7 +223,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         apagar = "psexec -accepteula -i 1 -s \\ec10 C:\bloqueo.bat"
         mensaje = MsgBox("Deseas Bloquear el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /c psexec -accepteula -i 1 -s \\ec10 C:\bloqueo.bat ")
 
         Else
@@ -236,7 +236,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         apagar = "shutdown -m \\ec10 -r"
         mensaje = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C " +
                 apagar)
 
@@ -267,7 +267,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         Encender = "wolcmd B0:22:7A:2C:F0:80 192.168.11.1 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C" +
                 Encender)
             PBEC01.Image = PBECIniciando.Image
@@ -295,7 +295,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         Encender = "wolcmd f0-92-1c-ef-9d-ef 192.168.11.17 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C" +
                 Encender)
 
@@ -309,7 +309,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         Encender = "wolcmd f0:92:1c:f0:cb:04 192.168.11.18 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C" +
                 Encender)
 
@@ -323,7 +323,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         Encender = "wolcmd B0:22:7A:2C:EF:E3 192.168.11.2 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C" +
                 Encender)
 
@@ -337,7 +337,7 @@ Partial Public Class EC_V21
         Dim mensaje As String
         Encender = "wolcmd B0:22:7A:2D:87:F6 192.168.11.3 255.255.255.0 1"
         mensaje = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If mensaje = 6 Then
+        If mensaje = vbYes Then
             Shell("cmd.exe /C" +
                 Encender)
 

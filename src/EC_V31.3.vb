@@ -10,13 +10,13 @@ Partial Public Class EC_V31
         'Bloquear Windows
         Dim Bloquear As String
         Bloquear = MsgBox("Deseas Bloquear el Equipo?", vbYesNo, "Si")
-        ' A vbYesNo box returns 6 for Yes. Any other answer exits without touching the machine.
-        If Bloquear = 6 Then
-            ' Shell starts cmd minimized (style 2) and returns at once without waiting for psexec,
+        ' Any answer other than Yes exits without touching the machine.
+        If Bloquear = vbYes Then
+            ' Shell starts cmd minimized and returns at once without waiting for psexec,
             ' so the image below records the request, not a confirmed lock. -i 1 -s runs the batch
             ' as System in session 1, the interactive desktop. -accepteula keeps the licence
             ' prompt from stalling the hidden window.
-            Shell("cmd.exe /c psexec -accepteula -i 1 -s \\192.168.11.20 C:\Bloqueo.bat ", 2)
+            Shell("cmd.exe /c psexec -accepteula -i 1 -s \\192.168.11.20 C:\Bloqueo.bat ", AppWinStyle.MinimizedFocus)
             ' Blocks the UI thread for 3 s, so the form neither repaints nor responds during the
             ' pause.
             Threading.Thread.Sleep(3000)
@@ -35,10 +35,10 @@ Partial Public Class EC_V31
         Comando_reiniciar = "shutdown -m \\192.168.11.20 -r"
         Dim Reiniciar As String
         Reiniciar = MsgBox("Deseas Reiniciar el Equipo?", vbYesNo, "Si")
-        If Reiniciar = 6 Then
+        If Reiniciar = vbYes Then
             ' The restart request needs administrative rights on the remote machine. A refusal is
             ' not reported here, because Shell does not wait for the result.
-            Shell("cmd.exe /C " & Comando_reiniciar, 2)
+            Shell("cmd.exe /C " & Comando_reiniciar, AppWinStyle.MinimizedFocus)
             Threading.Thread.Sleep(3000)
 
             PBEC20.Image = PBECReiniciando.Image
@@ -58,12 +58,12 @@ Partial Public Class EC_V31
         Comando_Instalacion = "C:\Windows\System32\PsExec.exe \\192.168.11.20 C:\Instaladores\Instalar.bat"
         Dim Copiar, Instalar As String
         Copiar = MsgBox("Deseas Realizar la Copia los Archivos?", vbYesNo, "Si")
-        If Copiar = 6 Then
-            Shell("cmd.exe /C " & Copiar_instalacion, 2, True)
+        If Copiar = vbYes Then
+            Shell("cmd.exe /C " & Copiar_instalacion, AppWinStyle.MinimizedFocus, True)
             ' Shell waits for xcopy to end, so the install prompt comes after the copy.
             Instalar = MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si")
-            If Instalar = 6 Then
-                Shell("cmd.exe /C " & Comando_Instalacion, 2)
+            If Instalar = vbYes Then
+                Shell("cmd.exe /C " & Comando_Instalacion, AppWinStyle.MinimizedFocus)
             Else
                 Exit Sub
             End If
@@ -135,8 +135,8 @@ Partial Public Class EC_V31
         Dim Encender As String
 
         Encender = MsgBox("Deseas Encender el Equipo?", vbYesNo, "Si")
-        If Encender = 6 Then
-            Shell("cmd.exe /C" & Comando_wol, 2)
+        If Encender = vbYes Then
+            Shell("cmd.exe /C" & Comando_wol, AppWinStyle.MinimizedFocus)
             ' Pings immediately after the wake command, without waiting for boot. A machine just
             ' woken can therefore still read as off.
             Verificar_Encendido_EC21()
@@ -170,8 +170,8 @@ Partial Public Class EC_V31
         Comando_OFF = "shutdown -m \\192.168.11.21 -s"
         Dim shutdown As String
         shutdown = MsgBox("Deseas Apagar el Equipo?", vbYesNo, "Si")
-        If shutdown = 6 Then
-            Shell("cmd.exe /C" & Comando_OFF, 2)
+        If shutdown = vbYes Then
+            Shell("cmd.exe /C" & Comando_OFF, AppWinStyle.MinimizedFocus)
 
             ' Shown as soon as the request is sent. The ping runs at once, so a reply only means
             ' the machine had not yet gone down.
@@ -197,10 +197,10 @@ Partial Public Class EC_V31
         'Bloquear Windows
         Dim Bloquear As String
         Bloquear = MsgBox("Deseas Bloquear el Equipo?", vbYesNo, "Si")
-        If Bloquear = 6 Then
+        If Bloquear = vbYes Then
             ' Same call as the EC20 lock, aimed at 192.168.11.21. The image below is set without
             ' confirming the lock.
-            Shell("cmd.exe /c psexec -accepteula -i 1 -s \\192.168.11.21 C:\Bloqueo.bat ", 2)
+            Shell("cmd.exe /c psexec -accepteula -i 1 -s \\192.168.11.21 C:\Bloqueo.bat ", AppWinStyle.MinimizedFocus)
             Threading.Thread.Sleep(3000)
             PBEC21.Image = PBECBloqueada.Image
         Else
@@ -216,8 +216,8 @@ Partial Public Class EC_V31
         Comando_reiniciar = "shutdown -m \\192.168.11.21 -r"
         Dim Reiniciar As String
         Reiniciar = MsgBox("Deseas Reiniciar el Equipo?", vbYesNo, "Si")
-        If Reiniciar = 6 Then
-            Shell("cmd.exe /C " & Comando_reiniciar, 2)
+        If Reiniciar = vbYes Then
+            Shell("cmd.exe /C " & Comando_reiniciar, AppWinStyle.MinimizedFocus)
             ' Blocks the UI thread for 3 s before the image changes.
             Threading.Thread.Sleep(3000)
 
@@ -238,12 +238,12 @@ Partial Public Class EC_V31
         Comando_Instalacion = "C:\Windows\System32\PsExec.exe \\192.168.11.21 C:\Instaladores\Instalar.bat"
         Dim Copiar, Instalar As String
         Copiar = MsgBox("Deseas Realizar la Copia los Archivos?", vbYesNo, "Si")
-        If Copiar = 6 Then
+        If Copiar = vbYes Then
             ' Shell waits for xcopy to end, so the install prompt comes after the copy.
-            Shell("cmd.exe /C " & Copiar_instalacion, 2, True)
+            Shell("cmd.exe /C " & Copiar_instalacion, AppWinStyle.MinimizedFocus, True)
             Instalar = MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si")
-            If Instalar = 6 Then
-                Shell("cmd.exe /C " & Comando_Instalacion, 2)
+            If Instalar = vbYes Then
+                Shell("cmd.exe /C " & Comando_Instalacion, AppWinStyle.MinimizedFocus)
             Else
                 Exit Sub
             End If
@@ -306,8 +306,8 @@ Partial Public Class EC_V31
         Dim Encender As String
 
         Encender = MsgBox("Deseas Encender el Equipo?", vbYesNo, "Si")
-        If Encender = 6 Then
-            Shell("cmd.exe /C" & Comando_wol, 2)
+        If Encender = vbYes Then
+            Shell("cmd.exe /C" & Comando_wol, AppWinStyle.MinimizedFocus)
             ' Pings immediately after the wake command, so a machine still booting reads as off.
             Verificar_Encendido_EC22()
         Else
@@ -338,10 +338,10 @@ Partial Public Class EC_V31
         Comando_OFF = "shutdown -m \\192.168.11.22 -s"
         Dim shutdown As String
         shutdown = MsgBox("Deseas Apagar el Equipo?", vbYesNo, "Si")
-        If shutdown = 6 Then
+        If shutdown = vbYes Then
             ' The ping below runs at once, so a reply only means the machine had not yet gone
             ' down.
-            Shell("cmd.exe /C" & Comando_OFF, 2)
+            Shell("cmd.exe /C" & Comando_OFF, AppWinStyle.MinimizedFocus)
 
             PBEC22.Image = PBECApagando1.Image
             If My.Computer.Network.Ping(My.Settings.Red_EC & "22", 500) Then
@@ -365,9 +365,9 @@ Partial Public Class EC_V31
         'Bloquear Windows
         Dim Bloquear As String
         Bloquear = MsgBox("Deseas Bloquear el Equipo?", vbYesNo, "Si")
-        If Bloquear = 6 Then
+        If Bloquear = vbYes Then
             ' Returns without waiting for psexec. The image below records the request only.
-            Shell("cmd.exe /c psexec -accepteula -i 1 -s \\192.168.11.22 C:\Bloqueo.bat ", 2)
+            Shell("cmd.exe /c psexec -accepteula -i 1 -s \\192.168.11.22 C:\Bloqueo.bat ", AppWinStyle.MinimizedFocus)
             Threading.Thread.Sleep(3000)
             PBEC22.Image = PBECBloqueada.Image
         Else
@@ -383,9 +383,9 @@ Partial Public Class EC_V31
         Comando_reiniciar = "shutdown -m \\192.168.11.22 -r"
         Dim Reiniciar As String
         Reiniciar = MsgBox("Deseas Reiniciar el Equipo?", vbYesNo, "Si")
-        If Reiniciar = 6 Then
+        If Reiniciar = vbYes Then
             ' Returns at once. The image and the later ping do not confirm the restart.
-            Shell("cmd.exe /C " & Comando_reiniciar, 2)
+            Shell("cmd.exe /C " & Comando_reiniciar, AppWinStyle.MinimizedFocus)
             Threading.Thread.Sleep(3000)
 
             PBEC22.Image = PBECReiniciando.Image
@@ -403,12 +403,12 @@ Partial Public Class EC_V31
         Comando_Instalacion = "C:\Windows\System32\PsExec.exe \\192.168.11.22 C:\Instaladores\Instalar.bat"
         Dim Copiar, Instalar As String
         Copiar = MsgBox("Deseas Realizar la Copia los Archivos?", vbYesNo, "Si")
-        If Copiar = 6 Then
+        If Copiar = vbYes Then
             ' Shell waits for xcopy to end, so the install prompt comes after the copy.
-            Shell("cmd.exe /C " & Copiar_instalacion, 2, True)
+            Shell("cmd.exe /C " & Copiar_instalacion, AppWinStyle.MinimizedFocus, True)
             Instalar = MsgBox("Deseas Realizar la Instalacion?", vbYesNo, "Si")
-            If Instalar = 6 Then
-                Shell("cmd.exe /C " & Comando_Instalacion, 2)
+            If Instalar = vbYes Then
+                Shell("cmd.exe /C " & Comando_Instalacion, AppWinStyle.MinimizedFocus)
             Else
                 Exit Sub
             End If
@@ -472,8 +472,8 @@ Partial Public Class EC_V31
         Dim Encender As String
 
         Encender = MsgBox("Deseas Encender el Equipo?", vbYesNo, "Si")
-        If Encender = 6 Then
-            Shell("cmd.exe /C" & Comando_wol, 2)
+        If Encender = vbYes Then
+            Shell("cmd.exe /C" & Comando_wol, AppWinStyle.MinimizedFocus)
             ' Pings immediately after the wake command, so a machine still booting reads as off.
             Verificar_Encendido_EC23()
         Else
@@ -505,10 +505,10 @@ Partial Public Class EC_V31
         Comando_OFF = "shutdown -m \\192.168.11.23 -s"
         Dim shutdown As String
         shutdown = MsgBox("Deseas Apagar el Equipo?", vbYesNo, "Si")
-        If shutdown = 6 Then
+        If shutdown = vbYes Then
             ' The ping below runs at once, so a reply only means the machine had not yet gone
             ' down.
-            Shell("cmd.exe /C" & Comando_OFF, 2)
+            Shell("cmd.exe /C" & Comando_OFF, AppWinStyle.MinimizedFocus)
 
             PBEC23.Image = PBECApagando1.Image
             If My.Computer.Network.Ping(My.Settings.Red_EC & "23", 500) Then
@@ -532,9 +532,9 @@ Partial Public Class EC_V31
         'Bloquear Windows
         Dim Bloquear As String
         Bloquear = MsgBox("Deseas Bloquear el Equipo?", vbYesNo, "Si")
-        If Bloquear = 6 Then
+        If Bloquear = vbYes Then
             ' Returns without waiting for psexec. The image below records the request only.
-            Shell("cmd.exe /c psexec -accepteula -i 1 -s \\192.168.11.23 C:\Bloqueo.bat ", 2)
+            Shell("cmd.exe /c psexec -accepteula -i 1 -s \\192.168.11.23 C:\Bloqueo.bat ", AppWinStyle.MinimizedFocus)
             Threading.Thread.Sleep(3000)
             PBEC23.Image = PBECBloqueada.Image
         Else
@@ -550,9 +550,9 @@ Partial Public Class EC_V31
         Comando_reiniciar = "shutdown -m \\192.168.11.23 -r"
         Dim Reiniciar As String
         Reiniciar = MsgBox("Deseas Reiniciar el Equipo?", vbYesNo, "Si")
-        If Reiniciar = 6 Then
+        If Reiniciar = vbYes Then
             ' Returns at once. The image and the later ping do not confirm the restart.
-            Shell("cmd.exe /C " & Comando_reiniciar, 2)
+            Shell("cmd.exe /C " & Comando_reiniciar, AppWinStyle.MinimizedFocus)
             Threading.Thread.Sleep(3000)
 
             PBEC23.Image = PBECReiniciando.Image

@@ -100,8 +100,8 @@ Partial Public Class Ingreso_Alumnos_V3
                         ' carries the matricula as the table holds it rather than as it was typed.
                         ' A DBNull here throws, is caught, and nothing is written.
                         Matricula_EC04.Text = Datos.Tables("alumnos").Rows(0)("matricula")
-                        ' Chr(13) only puts whitespace between the column list and VALUES.
-                        Registra = New MySqlCommand("INSERT INTO registros(matricula,hora_entrada,id_pc_lc)" & Chr(13) & "VALUES(@matricula,@hora_entrada,@id_pc_lc)", Conexion)
+                        ' vbCr only puts whitespace between the column list and VALUES.
+                        Registra = New MySqlCommand("INSERT INTO registros(matricula,hora_entrada,id_pc_lc)" & vbCr & "VALUES(@matricula,@hora_entrada,@id_pc_lc)", Conexion)
                         Registra.Parameters.AddWithValue("@matricula", Matricula_EC04.Text)
                         Registra.Parameters.AddWithValue("@hora_entrada", DateTime.Now)
                         Registra.Parameters.AddWithValue("@id_pc_lc", "04")
@@ -279,7 +279,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
                     If Ent <> 0 Then
                         Matricula_EC05.Text = Datos.Tables("alumnos").Rows(0)("matricula")
-                        Registra = New MySqlCommand("INSERT INTO registros(matricula,hora_entrada,id_pc_lc)" & Chr(13) & "VALUES(@matricula,@hora_entrada,@id_pc_lc)", Conexion)
+                        Registra = New MySqlCommand("INSERT INTO registros(matricula,hora_entrada,id_pc_lc)" & vbCr & "VALUES(@matricula,@hora_entrada,@id_pc_lc)", Conexion)
                         Registra.Parameters.AddWithValue("@matricula", Matricula_EC05.Text)
                         Registra.Parameters.AddWithValue("@hora_entrada", DateTime.Now)
                         Registra.Parameters.AddWithValue("@id_pc_lc", "05")
@@ -431,7 +431,7 @@ Partial Public Class Ingreso_Alumnos_V3
 
                     If Ent <> 0 Then
                         Matricula_EC06.Text = Datos.Tables("alumnos").Rows(0)("matricula")
-                        Registra = New MySqlCommand("INSERT INTO registros(matricula,hora_entrada,id_pc_lc)" & Chr(13) & "VALUES(@matricula,@hora_entrada,@id_pc_lc)", Conexion)
+                        Registra = New MySqlCommand("INSERT INTO registros(matricula,hora_entrada,id_pc_lc)" & vbCr & "VALUES(@matricula,@hora_entrada,@id_pc_lc)", Conexion)
                         Registra.Parameters.AddWithValue("@matricula", Matricula_EC06.Text)
                         Registra.Parameters.AddWithValue("@hora_entrada", DateTime.Now)
                         Registra.Parameters.AddWithValue("@id_pc_lc", "06")
