@@ -55,12 +55,12 @@ Partial Public Class Ingreso_Alumnos_V3
                     If registros <> 0 Then
                         ' Uses the matricula as stored in alumnos, so the log entry and the
                         ' message match the database rather than what was typed.
-                        Matricula_EC19.Text = CStr(Datos.Tables("alumnos").Rows(0)("matricula"))
+                        Matricula_EC19.Text = Datos.Tables("alumnos").Rows(0)("matricula")
                         Registra = New MySqlCommand("INSERT INTO registros(matricula,hora_entrada,id_pc_lc)" & vbCr & "VALUES(@matricula,@hora_entrada,@id_pc_lc)", Conexion)
                         Registra.Parameters.AddWithValue("@matricula", Matricula_EC19.Text)
                         Registra.Parameters.AddWithValue("@hora_entrada", Date.Now)
                         Registra.Parameters.AddWithValue("@id_pc_lc", "19")
-                        Nombre.Text = CStr(Datos.Tables("alumnos").Rows(0)("nombres"))
+                        Nombre.Text = Datos.Tables("alumnos").Rows(0)("nombres")
                         ' The entry is logged before the station is marked; if the insert throws,
                         ' the catch skips the state update. ExecuteNonQuery needs Conexion already
                         ' open, while Fill opens and closes a closed connection by itself.

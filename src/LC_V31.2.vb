@@ -68,7 +68,7 @@ Partial Public Class LC_V31
                     If result1 <> 0 Then
                         ' The box is rewritten with the stored value of the first matching row,
                         ' and that value is what gets inserted.
-                        Matricula_EC02.Text = CType(Datos.Tables("alumnos").Rows(0)("matricula"), String)
+                        Matricula_EC02.Text = Datos.Tables("alumnos").Rows(0)("matricula")
 
                         Registra = New MySql.Data.MySqlClient.MySqlCommand("INSERT INTO registros_lc(matricula,hora_entrada,hora_salida,id_pc_lc)" & vbCr &
                                                           "VALUES(@matricula,@hora_entrada,@hora_salida,@id_pc_lc)", Conexion)
@@ -248,7 +248,7 @@ Partial Public Class LC_V31
                     End If
 
                     If result1 <> 0 Then
-                        Matricula_EC03.Text = CType(Datos.Tables("alumnos").Rows(0)("matricula"), String)
+                        Matricula_EC03.Text = Datos.Tables("alumnos").Rows(0)("matricula")
 
                         Registra = New MySql.Data.MySqlClient.MySqlCommand("INSERT INTO registros_lc(matricula,hora_entrada,hora_salida,id_pc_lc)" & vbCr &
                                                           "VALUES(@matricula,@hora_entrada,@hora_salida,@id_pc_lc)", Conexion)
@@ -412,7 +412,7 @@ Partial Public Class LC_V31
                     End If
 
                     If result1 <> 0 Then
-                        Matricula_EC04.Text = CType(Datos.Tables("alumnos").Rows(0)("matricula"), String)
+                        Matricula_EC04.Text = Datos.Tables("alumnos").Rows(0)("matricula")
 
                         Registra = New MySql.Data.MySqlClient.MySqlCommand("INSERT INTO registros_lc(matricula,hora_entrada,hora_salida,id_pc_lc)" & vbCr &
                                                           "VALUES(@matricula,@hora_entrada,@hora_salida,@id_pc_lc)", Conexion)
