@@ -3,10 +3,10 @@ Partial Public Class EC_V21
 
     Private Sub ToolStripMenuItem69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem69.Click
         Dim wol As String = "wolcmd F0:92:1C:EC:7F:6F 192.168.11.19 255.255.255.0 1"
-        Dim da As String = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
+        Dim mensaje As String = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
         ' The result is stored as a string and converted back for this comparison with vbYes, so
         ' any other answer just returns.
-        If da = vbYes Then
+        If mensaje = vbYes Then
             ' Wait is False, so the click returns at once without waiting for the command or
             ' checking whether it succeeded.
             Shell("cmd.exe /C" & wol, AppWinStyle.MinimizedFocus, False, -1)

@@ -200,7 +200,7 @@ Partial Public Class EC_V22
         End If
     End Function
 
-    Function Verificar_Estado_de_Red__EC11()
+    Function Verificar_Estado_de_Red_EC11()
         If My.Computer.Network.Ping(My.Settings.Red_EC & "11", 100) Then
             PBEC11.Image = PBECBloqueada.Image
         Else
@@ -208,7 +208,7 @@ Partial Public Class EC_V22
         End If
 
     End Function
-    Function Verificar_Estado_de__Red_EC09()
+    Function Verificar_Estado_de_Red_EC09()
         If My.Computer.Network.Ping(My.Settings.Red_EC & "9", 100) Then
             PBEC09.Image = PBECBloqueada.Image
         Else
@@ -218,7 +218,7 @@ Partial Public Class EC_V22
     End Function
 
 
-    Function Verificar_Estado_de__Red_EC10()
+    Function Verificar_Estado_de_Red_EC10()
         If My.Computer.Network.Ping(My.Settings.Red_EC & "10", 100) Then
             PBEC10.Image = PBECBloqueada.Image
         Else
@@ -410,7 +410,7 @@ Partial Public Class EC_V22
         End If
 
         Await Tasks.Task.Delay(60000)
-        Verificar_Estado_de_Red__EC11()
+        Verificar_Estado_de_Red_EC11()
     End Sub
 
     Private Async Sub Encender_TSMEC09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMEC09.Click
@@ -441,7 +441,7 @@ Partial Public Class EC_V22
 
         Await Tasks.Task.Delay(40000)
 
-        Verificar_Estado_de__Red_EC09()
+        Verificar_Estado_de_Red_EC09()
 
     End Sub
 

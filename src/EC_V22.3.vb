@@ -6,7 +6,7 @@ Partial Public Class EC_V22
     Friend WithEvents PBEC09 As System.Windows.Forms.PictureBox
 
     Private Async Sub Apagar_EC09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Apagar_EC09.Click
-        Dim strLog, strShrCmd, resp1A As String
+        Dim strShrCmd, resp1A As String
 
         strShrCmd = "shutdown -m \\" & "ec09 " & "-s" ' Comando para Apagar
         resp1A = MsgBox("Deseas Apagar el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -40,7 +40,7 @@ Partial Public Class EC_V22
     End Sub
 
     Private Async Sub Encender_TSMEC10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Encender_EC10.Click
-        Dim strLog, strShrCmd, resp1C As String
+        Dim strShrCmd, resp1C As String
 
         strShrCmd = "wolcmd A4:1F:72:88:BF:B1 192.168.11.10 255.255.255.0 1" ' Comando para Encender
         resp1C = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
@@ -66,7 +66,7 @@ Partial Public Class EC_V22
 
         Await System.Threading.Tasks.Task.Delay(40000) ' PAUSAMOS LA EJECUCIÓN POR 40 SEG
         ' The final state comes from the network check rather than a fixed image.
-        Verificar_Estado_de__Red_EC10()
+        Verificar_Estado_de_Red_EC10()
     End Sub
 
     Private Sub EC_V22_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)

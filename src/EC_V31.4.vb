@@ -11,26 +11,26 @@ Partial Public Class EC_V31
     ''' </summary>
     Private Sub Menu_Instalar_EC23_Click(sender As Object, e As EventArgs) Handles Menu_Instalar_EC23.Click
 
-        Dim h As String : Dim i As String
+        Dim Copiar_instalacion As String : Dim Comando_Instalacion As String
 
         ' /d copies only files newer than those already there, so a rerun resends only changed
         ' installers. /c continues after errors and /y overwrites without asking.
-        h = "xcopy \\203.0.113.42\Instaladores \\192.168.11.23\Instaladores\ /s /e /c /k /y /d"
-        i = "C:\Windows\System32\PsExec.exe \\192.168.11.23 C:\Instaladores\Instalar.bat"
+        Copiar_instalacion = "xcopy \\203.0.113.42\Instaladores \\192.168.11.23\Instaladores\ /s /e /c /k /y /d"
+        Comando_Instalacion = "C:\Windows\System32\PsExec.exe \\192.168.11.23 C:\Instaladores\Instalar.bat"
 
-        Dim x As String
+        Dim Copiar As String
         ' The answer is kept as text, and comparing it with vbYes needs Option Strict off.
-        x = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
-        If x = vbYes Then
+        Copiar = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
+        If Copiar = vbYes Then
             ''------------------------------Realiza la Copia los Archivos-------------------------------------
-            Shell("cmd.exe /C " & h, AppWinStyle.MinimizedFocus, True)
+            Shell("cmd.exe /C " & Copiar_instalacion, AppWinStyle.MinimizedFocus, True)
             ''------------------------------------------------------------------------------------------------
-            Dim z As String
+            Dim Instalar As String
             ' Shell waits for xcopy to end, so the install prompt comes after the copy.
-            z = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
-            If z = vbYes Then
+            Instalar = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
+            If Instalar = vbYes Then
                 ''---------------------------Realiza la Instalacion de la Aplicaciones-----------------------------
-                Shell("cmd.exe /C " & i, AppWinStyle.MinimizedFocus)
+                Shell("cmd.exe /C " & Comando_Instalacion, AppWinStyle.MinimizedFocus)
                 ''------------------------------------------------------------------------------------------------
             Else
                 Exit Sub
@@ -51,10 +51,10 @@ Partial Public Class EC_V31
     ''' </summary>
     Private Sub Matricula_EC24_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Matricula_EC24.KeyDown
         Dim Ingreso As String
-        Dim A_24 As String
+        Dim Ocupado As String
 
-        A_24 = "UPDATE pcs_ec SET id_estado_pc=2 WHERE id_pc_ec=24"
-        Dim comando As New MySqlCommand(A_24, Conexion)
+        Ocupado = "UPDATE pcs_ec SET id_estado_pc=2 WHERE id_pc_ec=24"
+        Dim comando As New MySqlCommand(Ocupado, Conexion)
         ' Starts at 0, so an empty box goes to the not-found message. More than 255 matching rows
         ' would overflow the Byte and end in the Catch.
         Dim Contador As Byte
@@ -109,14 +109,14 @@ Partial Public Class EC_V31
     ''' </summary>
     Private Sub Menu_Encender_EC24_Click(sender As Object, e As EventArgs) Handles Menu_Encender_EC24.Click
 
-        Dim h As String
+        Dim Comando_wol As String
         Dim Host_EC24 As String = "192.168.11.24"
-        h = "wolcmd A4:1F:72:88:C8:06 192.168.11.24 255.255.255.0 1"
-        Dim z As String
-        z = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If z = vbYes Then
+        Comando_wol = "wolcmd A4:1F:72:88:C8:06 192.168.11.24 255.255.255.0 1"
+        Dim Encender As String
+        Encender = MsgBox("Deseas Encender el Equipo?", MsgBoxStyle.YesNo, "Si")
+        If Encender = vbYes Then
             ''---------------------------Enciende el  la Maquina Virtual-----------------------------
-            Shell("cmd.exe /C" & h, AppWinStyle.MinimizedFocus)
+            Shell("cmd.exe /C" & Comando_wol, AppWinStyle.MinimizedFocus)
             ''--------------------------------------------------------------------------------------------
             Verificar_Encendido_EC24()
         Else
@@ -159,14 +159,14 @@ Partial Public Class EC_V31
     ''' </summary>
     Private Sub Menu_Apagar_EC24_Click(sender As Object, e As EventArgs) Handles Menu_Apagar_EC24.Click
 
-        Dim h As String
-        h = "shutdown -m \\192.168.11.24 -s"
-        Dim z As String
+        Dim Comando_OFF As String
+        Comando_OFF = "shutdown -m \\192.168.11.24 -s"
+        Dim Apagar As String
 
-        z = MsgBox("Deseas Apagar el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If z = vbYes Then
+        Apagar = MsgBox("Deseas Apagar el Equipo?", MsgBoxStyle.YesNo, "Si")
+        If Apagar = vbYes Then
             ''---------------------------Apaga el  la Maquina Virtual-----------------------------
-            Shell("cmd.exe /C" & h, AppWinStyle.MinimizedFocus)
+            Shell("cmd.exe /C" & Comando_OFF, AppWinStyle.MinimizedFocus)
             PBEC24.Image = PBECApagando1.Image
             ''--------------------------------------------------------------------------------------------
             If My.Computer.Network.Ping(My.Settings.Red_EC & "24", 500) = True Then
@@ -190,12 +190,12 @@ Partial Public Class EC_V31
     ''' </summary>
     Private Sub Menu_Bloquear_EC24_Click(sender As Object, e As EventArgs) Handles Menu_Bloquear_EC24.Click
 
-        Dim h As String
-        h = "psexec -accepteula -i 1 -s \\192.168.11.24 C:\Bloqueo.bat"
-        Dim z As String
+        Dim Bloqueo As String
+        Bloqueo = "psexec -accepteula -i 1 -s \\192.168.11.24 C:\Bloqueo.bat"
+        Dim Bloquear As String
 
-        z = MsgBox("Deseas Bloquear el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If z = vbYes Then
+        Bloquear = MsgBox("Deseas Bloquear el Equipo?", MsgBoxStyle.YesNo, "Si")
+        If Bloquear = vbYes Then
             ''---------------------------Bloquea el  la Maquina Virtual-----------------------------
             Shell("cmd.exe /c psexec -accepteula -i 1 -s \\192.168.11.24 C:\Bloqueo.bat ", AppWinStyle.MinimizedFocus)
             ' The locked icon is set after a fixed wait. psexec's result is never read.
@@ -212,15 +212,15 @@ Partial Public Class EC_V31
     ''' restarting shows as off.
     ''' </summary>
     Private Sub Menu_Reiniciar_EC24_Click(sender As Object, e As EventArgs) Handles Menu_Reiniciar_EC24.Click
-        Dim h As String
+        Dim Comando_reiniciar As String
         Dim Host_EC24 As String = "192.168.11.24"
-        h = "shutdown -m \\192.168.11.24 -r"
+        Comando_reiniciar = "shutdown -m \\192.168.11.24 -r"
 
-        Dim z As String
-        z = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
-        If z = vbYes Then
+        Dim Reiniciar As String
+        Reiniciar = MsgBox("Deseas Reiniciar el Equipo?", MsgBoxStyle.YesNo, "Si")
+        If Reiniciar = vbYes Then
             ''---------------------------Reinicia el  la Maquina Virtual-----------------------------
-            Shell("cmd.exe /C " & h, AppWinStyle.MinimizedFocus)
+            Shell("cmd.exe /C " & Comando_reiniciar, AppWinStyle.MinimizedFocus)
 
             Threading.Thread.Sleep(3000)
             PBEC24.Image = PBECReiniciando.Image
@@ -242,22 +242,22 @@ Partial Public Class EC_V31
     ''' </summary>
     Private Sub Menu_Instalar_EC24_Click(sender As Object, e As EventArgs) Handles Menu_Instalar_EC24.Click
 
-        Dim h As String : Dim i As String
+        Dim Copiar_instalacion As String : Dim Comando_Instalacion As String
 
-        h = "xcopy \\203.0.113.42\Instaladores \\192.168.11.24\Instaladores\ /s /e /c /k /y /d"
-        i = "C:\Windows\System32\PsExec.exe \\192.168.11.24 C:\Instaladores\Instalar.bat"
+        Copiar_instalacion = "xcopy \\203.0.113.42\Instaladores \\192.168.11.24\Instaladores\ /s /e /c /k /y /d"
+        Comando_Instalacion = "C:\Windows\System32\PsExec.exe \\192.168.11.24 C:\Instaladores\Instalar.bat"
 
-        Dim x As String
-        x = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
-        If x = vbYes Then
+        Dim Copiar As String
+        Copiar = MsgBox("Deseas Realizar la Copia los Archivos?", MsgBoxStyle.YesNo, "Si")
+        If Copiar = vbYes Then
             ''------------------------------Realiza la Copia los Archivos-------------------------------------
-            Shell("cmd.exe /C " & h, AppWinStyle.MinimizedFocus, True)
+            Shell("cmd.exe /C " & Copiar_instalacion, AppWinStyle.MinimizedFocus, True)
             ''------------------------------------------------------------------------------------------------
-            Dim z As String
-            z = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
-            If z = vbYes Then
+            Dim Instalar As String
+            Instalar = MsgBox("Deseas Realizar la Instalacion?", MsgBoxStyle.YesNo, "Si")
+            If Instalar = vbYes Then
                 ''---------------------------Realiza la Instalacion de la Aplicaciones-----------------------------
-                Shell("cmd.exe /C " & i, AppWinStyle.MinimizedFocus)
+                Shell("cmd.exe /C " & Comando_Instalacion, AppWinStyle.MinimizedFocus)
                 ''------------------------------------------------------------------------------------------------
             Else
                 Exit Sub
