@@ -79,15 +79,15 @@ Partial Public Class Ingreso_Alumnos_V3
 
     '                                                                       Codigo para EC09
     Private Sub Matricula_EC09_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Matricula_EC09.KeyDown
-        Dim CommanD As MySqlCommand
+        Dim COMANDO_ASIGNACION As MySqlCommand
         ' The PC number appears three times and must agree: id_pc_lc here (09), the @id_pc_lc
         ' value ("09") and the handler's textbox. For EC09 the address used elsewhere is
         ' 192.168.11.9.
-        Dim EnCompU As String = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=09"
+        Dim CONSULTA_ASIGNACION As String = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=09"
         Dim Comando As String
         Dim Auxiliar As Byte
 
-        CommanD = New MySqlCommand(EnCompU, Conexion)
+        COMANDO_ASIGNACION = New MySqlCommand(CONSULTA_ASIGNACION, Conexion)
 
         ' KeyData includes modifier keys, so only a bare Enter starts the sign-in; Shift+Enter or
         ' Ctrl+Enter does nothing.
@@ -121,7 +121,7 @@ Partial Public Class Ingreso_Alumnos_V3
                         ' not marked. If the update fails, the visit stays recorded and the PC's
                         ' state is unchanged.
                         Registra.ExecuteNonQuery()
-                        CommanD.ExecuteNonQuery()
+                        COMANDO_ASIGNACION.ExecuteNonQuery()
                         MsgBox("Matricula Registrada  " & Nombre.Text, vbInformation, "Aviso")
                     Else
                         MsgBox("Matricula no encontrada")
@@ -225,8 +225,7 @@ Partial Public Class Ingreso_Alumnos_V3
             PBEC09.Image = PBECApagando1.Image
             ' The ping runs right after Shell returns and waits at most 500 ms, so it tests the PC
             ' before the shutdown command has had time to act.
-            Dim result As Boolean = My.Computer.Network.Ping(My.Settings.Red_EC & "9", 500)
-            If result Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "9", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -306,12 +305,12 @@ Partial Public Class Ingreso_Alumnos_V3
 
     '                                                                       Codigo para EC10
     Private Sub Matricula_EC10_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Matricula_EC10.KeyDown
-        Dim CommanD As MySqlCommand
-        Dim EnCompU As String = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=10"
+        Dim COMANDO_ASIGNACION As MySqlCommand
+        Dim CONSULTA_ASIGNACION As String = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=10"
         Dim Comando As String
         Dim Auxiliar As Byte
 
-        CommanD = New MySqlCommand(EnCompU, Conexion)
+        COMANDO_ASIGNACION = New MySqlCommand(CONSULTA_ASIGNACION, Conexion)
 
         Select Case e.KeyData
             Case Keys.Enter
@@ -333,7 +332,7 @@ Partial Public Class Ingreso_Alumnos_V3
                         Registra.Parameters.AddWithValue("@id_pc_lc", "10")
                         Nombre.Text = Datos.Tables("alumnos").Rows(0).Item("nombres")
                         Registra.ExecuteNonQuery()
-                        CommanD.ExecuteNonQuery()
+                        COMANDO_ASIGNACION.ExecuteNonQuery()
                         MsgBox("Matricula Registrada  " & Nombre.Text, vbInformation, "Aviso")
                     Else
                         MsgBox("Matricula no encontrada")
@@ -418,8 +417,7 @@ Partial Public Class Ingreso_Alumnos_V3
             PBEC10.Image = PBECApagando1.Image
             ' As for EC09, the ping runs immediately with a 500 ms limit, and the picture ends as
             ' PBECApagada after 3 s.
-            Dim result As Boolean = My.Computer.Network.Ping(My.Settings.Red_EC & "10", 500)
-            If result Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "10", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
@@ -494,13 +492,13 @@ Partial Public Class Ingreso_Alumnos_V3
 
     '                                                                       Codigo para EC11
     Private Sub Matricula_EC11_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Matricula_EC11.KeyDown
-        Dim CommanD As MySqlCommand
+        Dim COMANDO_ASIGNACION As MySqlCommand
         ' Same sign-in as EC09. The number 11 here and "11" in @id_pc_lc must agree.
-        Dim EnCompU As String = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=11"
+        Dim CONSULTA_ASIGNACION As String = "UPDATE pcs_lc SET id_estado_pc=2 WHERE id_pc_lc=11"
         Dim Comando As String
         Dim Auxiliar As Byte
 
-        CommanD = New MySqlCommand(EnCompU, Conexion)
+        COMANDO_ASIGNACION = New MySqlCommand(CONSULTA_ASIGNACION, Conexion)
 
         Select Case e.KeyData
             Case Keys.Enter
@@ -522,7 +520,7 @@ Partial Public Class Ingreso_Alumnos_V3
                         Registra.Parameters.AddWithValue("@id_pc_lc", "11")
                         Nombre.Text = Datos.Tables("alumnos").Rows(0).Item("nombres")
                         Registra.ExecuteNonQuery()
-                        CommanD.ExecuteNonQuery()
+                        COMANDO_ASIGNACION.ExecuteNonQuery()
                         MsgBox("Matricula Registrada  " & Nombre.Text, vbInformation, "Aviso")
                     Else
                         MsgBox("Matricula no encontrada")
@@ -609,8 +607,7 @@ Partial Public Class Ingreso_Alumnos_V3
             Shell("cmd.exe /C" & Comando, vbMinimizedFocus)
             PBEC11.Image = PBECApagando1.Image
 
-            Dim result As Boolean = My.Computer.Network.Ping(My.Settings.Red_EC & "11", 500)
-            If result Then
+            If My.Computer.Network.Ping(My.Settings.Red_EC & "11", 500) Then
                 MsgBox("Responde al Ping.")
             Else
                 MsgBox("No Responde al Ping.")
